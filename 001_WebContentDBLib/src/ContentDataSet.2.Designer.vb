@@ -41,6 +41,8 @@ Partial Public Class ContentDataSet
         MyBase.Tables.Add(Me.tabletblWebDomainLink)
         Me.tabletblNews = New tblNewsDataTable()
         MyBase.Tables.Add(Me.tabletblNews)
+        Me.tabletblDomainCode = New tblDomainCodeDataTable()
+        MyBase.Tables.Add(Me.tabletblDomainCode)
         Me.relationtblModule_tblModuleItem = New Global.System.Data.DataRelation("tblModule_tblModuleItem", New Global.System.Data.DataColumn() {Me.tabletblModule.ModuleIDColumn}, New Global.System.Data.DataColumn() {Me.tabletblModuleItem.ModuleIDColumn}, false)
         Me.Relations.Add(Me.relationtblModule_tblModuleItem)
         Me.relationtblModuleItem_tblModuleContent = New Global.System.Data.DataRelation("tblModuleItem_tblModuleContent", New Global.System.Data.DataColumn() {Me.tabletblModuleItem.ModuleIDColumn, Me.tabletblModuleItem.ModuleItemIDColumn}, New Global.System.Data.DataColumn() {Me.tabletblModuleContent.ModuleIDColumn, Me.tabletblModuleContent.ModuleItemIDColumn}, false)
@@ -150,6 +152,11 @@ Partial Public Class ContentDataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function ShouldSerializetblNews() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializetblDomainCode() As Boolean
         Return false
     End Function
     

@@ -43,6 +43,8 @@ Partial Public Class ContentDataSet
     
     Private tabletblNews As tblNewsDataTable
     
+    Private tabletblDomainCode As tblDomainCodeDataTable
+    
     Private relationtblModule_tblModuleItem As Global.System.Data.DataRelation
     
     Private relationtblModuleItem_tblModuleContent As Global.System.Data.DataRelation
@@ -147,6 +149,9 @@ Partial Public Class ContentDataSet
             End If
             If (Not (ds.Tables("tblNews")) Is Nothing) Then
                 MyBase.Tables.Add(New tblNewsDataTable(ds.Tables("tblNews")))
+            End If
+            If (Not (ds.Tables("tblDomainCode")) Is Nothing) Then
+                MyBase.Tables.Add(New tblDomainCodeDataTable(ds.Tables("tblDomainCode")))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -310,6 +315,15 @@ Partial Public Class ContentDataSet
     End Property
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property tblDomainCode() As tblDomainCodeDataTable
+        Get
+            Return Me.tabletblDomainCode
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.ComponentModel.BrowsableAttribute(true),  _
      Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
     Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
@@ -415,6 +429,9 @@ Partial Public Class ContentDataSet
             End If
             If (Not (ds.Tables("tblNews")) Is Nothing) Then
                 MyBase.Tables.Add(New tblNewsDataTable(ds.Tables("tblNews")))
+            End If
+            If (Not (ds.Tables("tblDomainCode")) Is Nothing) Then
+                MyBase.Tables.Add(New tblDomainCodeDataTable(ds.Tables("tblDomainCode")))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -539,6 +556,12 @@ Partial Public Class ContentDataSet
         If (initTable = true) Then
             If (Not (Me.tabletblNews) Is Nothing) Then
                 Me.tabletblNews.InitVars
+            End If
+        End If
+        Me.tabletblDomainCode = CType(MyBase.Tables("tblDomainCode"),tblDomainCodeDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tabletblDomainCode) Is Nothing) Then
+                Me.tabletblDomainCode.InitVars
             End If
         End If
         Me.relationtblModule_tblModuleItem = Me.Relations("tblModule_tblModuleItem")

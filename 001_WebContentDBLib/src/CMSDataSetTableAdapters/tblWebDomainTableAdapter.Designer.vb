@@ -95,7 +95,7 @@ Namespace CMSDataSetTableAdapters
             tableMapping.ColumnMappings.Add("DomainCode", "DomainCode")
             tableMapping.ColumnMappings.Add("URL", "URL")
             tableMapping.ColumnMappings.Add("CountryCode", "CountryCode")
-            tableMapping.ColumnMappings.Add("HottdeskURL", "HottdeskURL")
+            tableMapping.ColumnMappings.Add("RentanixURL", "RentanixURL")
             tableMapping.ColumnMappings.Add("IncEnquiry", "IncEnquiry")
             tableMapping.ColumnMappings.Add("GoogleAcct", "GoogleAcct")
             tableMapping.ColumnMappings.Add("FooterLinkText", "FooterLinkText")
@@ -107,8 +107,8 @@ Namespace CMSDataSetTableAdapters
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
             Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[tblWebDomain] WHERE (([DomainCode] = @Original_DomainCode) AND"& _ 
-                " ([URL] = @Original_URL) AND ([CountryCode] = @Original_CountryCode) AND ([Hott"& _ 
-                "deskURL] = @Original_HottdeskURL) AND ([IncEnquiry] = @Original_IncEnquiry) AND ("& _ 
+                " ([URL] = @Original_URL) AND ([CountryCode] = @Original_CountryCode) AND ([Rent"& _ 
+                "anixURL] = @Original_HottdeskURL) AND ([IncEnquiry] = @Original_IncEnquiry) AND ("& _ 
                 "[GoogleAcct] = @Original_GoogleAcct) AND ((@IsNull_FooterLinkText = 1 AND [Foote"& _ 
                 "rLinkText] IS NULL) OR ([FooterLinkText] = @Original_FooterLinkText)) AND ((@IsN"& _ 
                 "ull_Description = 1 AND [Description] IS NULL) OR ([Description] = @Original_Des"& _ 
@@ -119,7 +119,7 @@ Namespace CMSDataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_DomainCode", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DomainCode", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_URL", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "URL", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_CountryCode", Global.System.Data.SqlDbType.Char, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CountryCode", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
-            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_HottdeskURL", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "HottdeskURL", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_HottdeskURL", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "RentanixURL", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_IncEnquiry", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "IncEnquiry", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_GoogleAcct", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "GoogleAcct", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_FooterLinkText", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "FooterLinkText", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
@@ -132,18 +132,18 @@ Namespace CMSDataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_WebSiteType", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "WebSiteType", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[tblWebDomain] ([DomainCode], [URL], [CountryCode], [HottdeskURL"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[tblWebDomain] ([DomainCode], [URL], [CountryCode], [RentanixURL"& _ 
                 "], [IncEnquiry], [GoogleAcct], [FooterLinkText], [Description], [Active], [Title"& _ 
                 "Tag], [WebSiteType]) VALUES (@DomainCode, @URL, @CountryCode, @HottdeskURL, @Inc"& _ 
                 "Enquiry, @GoogleAcct, @FooterLinkText, @Description, @Active, @TitleTag, @WebSite"& _ 
-                "Type);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT DomainCode, URL, CountryCode, HottdeskURL, IncEnquiry, Google"& _ 
+                "Type);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT DomainCode, URL, CountryCode, RentanixURL, IncEnquiry, Google"& _ 
                 "Acct, FooterLinkText, Description, Active, TitleTag, WebSiteType FROM tblWebDoma"& _ 
                 "in WHERE (DomainCode = @DomainCode)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DomainCode", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DomainCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@URL", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "URL", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CountryCode", Global.System.Data.SqlDbType.Char, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CountryCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@HottdeskURL", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "HottdeskURL", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@HottdeskURL", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "RentanixURL", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IncEnquiry", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "IncEnquiry", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@GoogleAcct", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "GoogleAcct", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FooterLinkText", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "FooterLinkText", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -154,25 +154,25 @@ Namespace CMSDataSetTableAdapters
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[tblWebDomain] SET [DomainCode] = @DomainCode, [URL] = @URL, [Countr"& _ 
-                "yCode] = @CountryCode, [HottdeskURL] = @HottdeskURL, [IncEnquiry] = @IncEnquiry,"& _ 
+                "yCode] = @CountryCode, [RentanixURL] = @HottdeskURL, [IncEnquiry] = @IncEnquiry,"& _ 
                 " [GoogleAcct] = @GoogleAcct, [FooterLinkText] = @FooterLinkText, [Description] ="& _ 
                 " @Description, [Active] = @Active, [TitleTag] = @TitleTag, [WebSiteType] = @WebS"& _ 
                 "iteType WHERE (([DomainCode] = @Original_DomainCode) AND ([URL] = @Original_URL)"& _ 
-                " AND ([CountryCode] = @Original_CountryCode) AND ([HottdeskURL] = @Original_Hott"& _ 
+                " AND ([CountryCode] = @Original_CountryCode) AND ([RentanixURL] = @Original_Hott"& _ 
                 "deskURL) AND ([IncEnquiry] = @Original_IncEnquiry) AND ([GoogleAcct] = @Original_"& _ 
                 "GoogleAcct) AND ((@IsNull_FooterLinkText = 1 AND [FooterLinkText] IS NULL) OR (["& _ 
                 "FooterLinkText] = @Original_FooterLinkText)) AND ((@IsNull_Description = 1 AND [D"& _ 
                 "escription] IS NULL) OR ([Description] = @Original_Description)) AND ([Active] ="& _ 
                 " @Original_Active) AND ((@IsNull_TitleTag = 1 AND [TitleTag] IS NULL) OR ([Title"& _ 
                 "Tag] = @Original_TitleTag)) AND ([WebSiteType] = @Original_WebSiteType));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SE"& _ 
-                "LECT DomainCode, URL, CountryCode, HottdeskURL, IncEnquiry, GoogleAcct, FooterLi"& _ 
+                "LECT DomainCode, URL, CountryCode, RentanixURL, IncEnquiry, GoogleAcct, FooterLi"& _ 
                 "nkText, Description, Active, TitleTag, WebSiteType FROM tblWebDomain WHERE (Doma"& _ 
                 "inCode = @DomainCode)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DomainCode", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DomainCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@URL", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "URL", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CountryCode", Global.System.Data.SqlDbType.Char, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CountryCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@HottdeskURL", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "HottdeskURL", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@HottdeskURL", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "RentanixURL", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IncEnquiry", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "IncEnquiry", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@GoogleAcct", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "GoogleAcct", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FooterLinkText", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "FooterLinkText", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -183,7 +183,7 @@ Namespace CMSDataSetTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_DomainCode", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DomainCode", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_URL", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "URL", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_CountryCode", Global.System.Data.SqlDbType.Char, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CountryCode", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_HottdeskURL", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "HottdeskURL", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_HottdeskURL", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "RentanixURL", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_IncEnquiry", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "IncEnquiry", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_GoogleAcct", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "GoogleAcct", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_FooterLinkText", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "FooterLinkText", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
@@ -207,7 +207,7 @@ Namespace CMSDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT DomainCode, URL, CountryCode, HottdeskURL, IncEnquiry, GoogleAcct, FooterLi"& _ 
+            Me._commandCollection(0).CommandText = "SELECT DomainCode, URL, CountryCode, RentanixURL, IncEnquiry, GoogleAcct, FooterLi"& _ 
                 "nkText, Description, Active, TitleTag, WebSiteType FROM dbo.tblWebDomain"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub

@@ -2,6 +2,14 @@ Namespace CustomControl
 Partial Class ActivityBar
     Inherits System.Windows.Forms.UserControl
 
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+    End Sub
+
     Private components As System.ComponentModel.IContainer
 
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -112,6 +112,33 @@ Partial Public Class ActivityBar
         _update = True
     End Sub
 
+    Private Sub Activate()
+        ' The block image moves Speed pixels a step across the bar and turns back at either end.
+        ' When NeedsUpdate is set, it takes one step for each call to UpdateBar.
+        image = blockImage.Images(0)
+        rect = New System.Drawing.Rectangle(0, 0, _blockWidth, Me.Height)
+        _reversing = False
+        Do
+            If Not _needsUpdate Or _update Then
+                _update = False
+                If _reversing Then
+                    rect.X -= _Speed
+                Else
+                    rect.X += _Speed
+                End If
+                If rect.Right >= Me.Width Then
+                    rect.X = Me.Width - rect.Width
+                    _reversing = True
+                ElseIf rect.X <= 0 Then
+                    rect.X = 0
+                    _reversing = False
+                End If
+                Me.Invalidate()
+            End If
+            System.Threading.Thread.Sleep(50)
+        Loop
+    End Sub
+
 
 #End Region
 End Class
