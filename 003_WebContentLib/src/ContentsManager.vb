@@ -495,7 +495,7 @@ Public Class ContentsManager
 
     <System.ComponentModel.Browsable(False)> _
     Private Function GetProductType(ByVal ItemID As String) As ProductType
-        For Each Row As tblVirtualProductRow In ProductData.tblVirtualProduct.Rows
+        For Each Row As ProductDataSet.tblVirtualProductRow In ProductData.tblVirtualProduct.Rows
             If Not Row.IsItemIDNull AndAlso Row.ItemID = ItemID Then
                 Return CType(Row.ProductCode, ProductType)
             End If
@@ -813,7 +813,7 @@ Public Class ContentsManager
                 End If
             End With
         Catch ex As Exception
-            WriteErrLog(ex)
+            LogFunction.WriteErrLog(ex)
         End Try
     End Sub
     Public Function GetProduct(ByVal ProductCode As ProductType) As Product

@@ -79,6 +79,7 @@ Module Globals
     ''' </summary>
     Private Function GetLatestCacheFile(ByVal CacheType As CacheType) As System.IO.FileInfo
         Dim di As New System.IO.DirectoryInfo(BaseCacheFilePath)
+        If Not di.Exists Then di.Create()
         Dim f As System.IO.FileInfo = Nothing
         Dim fInfos As System.IO.FileInfo() = di.GetFiles(CacheType.ToString & "*.xml")
         If fInfos.Length = 0 Then

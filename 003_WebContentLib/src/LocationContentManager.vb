@@ -131,7 +131,7 @@ Public Class LocationContentManager
             If MyLocation Is Nothing Then
                 Return String.Empty
             End If
-            Return MyLocation(LanguageCode)
+            Return MyLocation.MapImageFile(LanguageCode)
         End Get
     End Property
 

@@ -25,9 +25,8 @@ Public Class MenuList1
 
     Public ReadOnly Property MenuList2Count() As Integer
         Get
-            ' Counts children through the DataSet relation named "MenuList2ID". GetChildRows
-            ' throws ArgumentException if no relation with that name exists.
-            Return _Row.GetChildRows("MenuList2ID").Length
+            ' Counts children through the DataSet relation between tblMenuList1 and tblMenuList2.
+            Return _Row.GetChildRows("tblMenuList1_tblMenuList2").Length
         End Get
     End Property
 

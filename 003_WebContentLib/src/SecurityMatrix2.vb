@@ -36,7 +36,7 @@ Public Class SecurityMatrix2
 
     Public ReadOnly Property TagOnToolBar() As String
         Get
-            Return _Row.TagOnToolbar
+            Return _MenuList2.TagOnToolbar
         End Get
     End Property
 

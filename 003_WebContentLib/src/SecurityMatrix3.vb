@@ -46,7 +46,7 @@ Public Class SecurityMatrix3
 
     Public ReadOnly Property TagOnToolBar() As String
         Get
-            Return _Row.TagOnToolbar
+            Return _MenuList3.TagOnToolbar
         End Get
     End Property
 

@@ -1631,7 +1631,7 @@ Public Class WebContentSystem
 
     End Function
     Public Function GetSecurityGroup(ByVal SecurityGroupID As Integer) As SecurityGroup
-        Return New SecurityGroup(Me.MyCMSData.tblSecurityGroup.Select("SecurityGroupID =" & SecurityGroupID))
+        Return New SecurityGroup(CType(Me.MyCMSData.tblSecurityGroup.Select("SecurityGroupID =" & SecurityGroupID)(0), CMSDataSet.tblSecurityGroupRow))
     End Function
 #End Region
 
@@ -1964,7 +1964,7 @@ Public Class WebContentSystem
         dr.DomainCode = Me.GetNextWebDomainCode
         dr.URL = URL
         dr.CountryCode = Country.CountryCode
-        dr.HottdeskURL = HottdeskURL
+        dr.RentanixURL = HottdeskURL
         dr.IncEnquiry = True
         dr.GoogleAcct = GoogleAcct
         dr.FooterLinkText = FooterLinkText

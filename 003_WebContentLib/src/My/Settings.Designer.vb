@@ -20,7 +20,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost/WebContentWebService/WebContentWebService.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8080/WebContentWebService.asmx")>  _
         Public ReadOnly Property WebContentWebServiceURL() As String
             Get
                 Return CType(Me("WebContentWebServiceURL"),String)
@@ -30,7 +30,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSetting(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:1204/WebContentWebService.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8080/WebContentWebService.asmx")>  _
         Public ReadOnly Property WebContentLib_WebContentWebService_WebContentWebService() As String
             Get
                 Return CType(Me("WebContentLib_WebContentWebService_WebContentWebService"),String)

@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="WebContentWebService.asmx.vb" Class="WebContentWebService.WebContentWebService" %>
