@@ -9,7 +9,7 @@ pkgs=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 runner="$pkgs/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 export MONO_IOMAP=all USERPROFILE="${USERPROFILE:-$PWD/run/userprofile}"
 mkdir -p "$USERPROFILE" run
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/WebContent.Tests/bin/Debug/net48/WebContent.Tests.dll -parallel none -xml run/tests.xml 2>&1 | tee run/tests.log
+xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/WebContent.Tests/bin/Debug/net48/WebContent.Tests.dll -parallel none -noshadow -xml run/tests.xml 2>&1 | tee run/tests.log
 total=$(grep -o 'Total="[0-9]*"' run/tests.xml | head -1 | grep -o '[0-9]*')
 failed=$(grep -o 'failed="[0-9]*"' run/tests.xml | head -1 | grep -o '[0-9]*')
 errors=$(grep -o 'errors="[0-9]*"' run/tests.xml | head -1 | grep -o '[0-9]*')

@@ -94,7 +94,7 @@ SELECT tblEnquiry.RefNo, tblEnquiry.Firstname, tblEnquiry.Lastname, tblEnquiry.C
     CASE tblEnquiry.ContactMethod WHEN 1 THEN 'Email' WHEN 2 THEN 'Phone' END AS ContactMethodDesc,
     tblEnquiry.DomainCode, tblEnquiry.DateCreated,
     tblMyInterest.MyInterestType,
-    CASE tblMyInterest.MyInterestType WHEN 1 THEN 'Product' WHEN 2 THEN 'Location' WHEN 3 THEN 'Country' END AS MyInterestTypeDesc,
+    CASE tblMyInterest.MyInterestType WHEN 1 THEN 'Product' END AS MyInterestTypeDesc,
     tblBookTour.TourDate, tblBookTour.TourHour, tblBookTour.TourMin,
     REPLACE(REPLACE(REPLACE('dd/MM/yyyy', 'dd', SUBSTRING(tblBookTour.TourDate, 7, 2)), 'MM', SUBSTRING(tblBookTour.TourDate, 5, 2)), 'yyyy', SUBSTRING(tblBookTour.TourDate, 1, 4)) AS TourDateDesc,
     REPLACE(REPLACE('hh:mi', 'hh', SUBSTRING(CAST(100 + tblBookTour.TourHour AS NVARCHAR(3)), 2, 2)), 'mi', SUBSTRING(CAST(100 + tblBookTour.TourMin AS NVARCHAR(3)), 2, 2)) AS TourTimeDesc,
@@ -115,13 +115,14 @@ GO
 -- =============================================================================================
 INSERT INTO tblSite (SiteID, LocationCode, CityCode, CurrencyCode, TaxName, TaxRate, ServiceTaxName, ServiceTaxRate)
 VALUES ('HK001', 'HK1', 'HKHK', 'HKD', 'Tax', 0, 'Service charge', 0.1000000000);
-INSERT INTO tblSiteItemPrice (SiteID, ItemID, Price, USDPrice, DiscountRate, TaskTimerOffset) VALUES ('HK001', 'VO', 1200.0000, 154.0000, 0.1500000000, NULL);
+INSERT INTO tblSiteItemPrice (SiteID, ItemID, Price, USDPrice, DiscountRate, TaskTimerOffset) VALUES ('HK001', 'ADDR', 800.0000, 103.0000, NULL, NULL);
 INSERT INTO tblSiteItemPrice (SiteID, ItemID, Price, USDPrice, DiscountRate, TaskTimerOffset) VALUES ('HK001', 'MR', 450.0000, 58.0000, NULL, 0.9000000000);
+INSERT INTO tblSiteItemPrice (SiteID, ItemID, Price, USDPrice, DiscountRate, TaskTimerOffset) VALUES ('HK001', 'VP', 1200.0000, 154.0000, 0.1500000000, NULL);
 INSERT INTO tblSiteSuitePrice (SiteID, MinPrice, MaxPrice) VALUES ('HK001', 8000.0000, 25000.0000);
 INSERT INTO tblExchangeRate (CurrencyCode, ExchangeRate) VALUES ('HKD', 0.1282000000);
 INSERT INTO tblExchangeRate (CurrencyCode, ExchangeRate) VALUES ('USD', 1.0000000000);
 INSERT INTO tblSiteDefaultDepositRule (SiteID, Deposit, DateCreated, CreateBy, DateUpdate, UpdateBy)
 VALUES ('HK001', 2400.0000, '2024-01-01T00:00:00', 'admin', '2024-01-01T00:00:00', 'admin');
 INSERT INTO tblSiteCustomDepositRule (SiteID, ItemID, Deposit, DateCreated, CreateBy, DateUpdate, UpdateBy)
-VALUES ('HK001', 'VO', 1200.0000, '2024-01-01T00:00:00', 'admin', '2024-01-01T00:00:00', 'admin');
+VALUES ('HK001', 'VP', 1200.0000, '2024-01-01T00:00:00', 'admin', '2024-01-01T00:00:00', 'admin');
 GO

@@ -623,9 +623,9 @@ INSERT INTO tblCorporateGovFileVersion (VersionNo) VALUES (1);
 INSERT INTO tblSmartOfficeVersion (VersionNo) VALUES (1);
 INSERT INTO tblBusinessServiceVersion (VersionNo) VALUES (1);
 
--- Languages (LanguageCode holds 003_WebContentLib's LanguageCode enum values)
-INSERT INTO tblLanguage (LanguageCode, LanguageISOCode, DisplayCaption, DisplayURL, Active, Description, ContentCode) VALUES (1, 'eng', 'English', 'en', 1, 'English', 'en');
-INSERT INTO tblLanguage (LanguageCode, LanguageISOCode, DisplayCaption, DisplayURL, Active, Description, ContentCode) VALUES (2, 'chi', 'Chinese', 'zh', 1, 'Chinese', 'zh');
+-- Languages (LanguageCode and LanguageISOCode are 003_WebContentLib's LanguageCode values and names)
+INSERT INTO tblLanguage (LanguageCode, LanguageISOCode, DisplayCaption, DisplayURL, Active, Description, ContentCode) VALUES (1, 'ENG', 'English', 'en', 1, 'English', 'en');
+INSERT INTO tblLanguage (LanguageCode, LanguageISOCode, DisplayCaption, DisplayURL, Active, Description, ContentCode) VALUES (2, 'CHI', 'Chinese', 'zh', 1, 'Chinese', 'zh');
 
 -- Web domains (DomainCode 1 is the editor's DefaultDomainCode) and their languages
 INSERT INTO tblWebDomain (DomainCode, URL, CountryCode, RentanixURL, IncEnquiry, GoogleAcct, FooterLinkText, Description, Active, TitleTag, WebSiteType)
@@ -733,19 +733,29 @@ VALUES ('HK1', 'central-tower', 'HKHK', '2000 0010', '2000 0011', '+852', 22.281
 INSERT INTO tblLocationContent (LocationCode, LanguageCode, LocationName, AboutLocation, Addr1, Addr2, Addr3, MetaKeywords, MetaContents, PageTitle, HeaderDescription, AltTag, Header, DomainCode)
 VALUES ('HK1', 1, 'Central Tower', 'A business centre on the 20th floor.', '20/F Central Tower', '1 Queen''s Road', 'Central', 'central office', 'Offices in Central', 'Central Tower', 'Central Tower business centre', 'Central Tower', 'Central Tower', 1);
 INSERT INTO tblLocationOnDomain (LocationCode, SEOName, DomainCode, ShowLocation) VALUES ('HK1', 'central-tower', 1, 1);
-INSERT INTO tblLocationFacility (FacilityTypeID, Description) VALUES (1, 'Meeting rooms');
-INSERT INTO tblLocationFacilityContent (LocationCode, FacilityTypeID, LanguageCode, Content, idx) VALUES ('HK1', 1, 1, 'Four meeting rooms with video conferencing.', 1);
-INSERT INTO tblTransport (TransportID, Description) VALUES (1, 'MTR');
-INSERT INTO tblLocationTransport (LocationCode, TransportID) VALUES ('HK1', 1);
-INSERT INTO tblLocationTransportContent (LocationCode, TransportID, Title, Content, LanguageCode) VALUES ('HK1', 1, 'MTR', 'Two minutes from Central station.', 1);
+INSERT INTO tblLocationFacility (FacilityTypeID, Description) VALUES (1, 'Service');
+INSERT INTO tblLocationFacility (FacilityTypeID, Description) VALUES (2, 'Meeting Room');
+INSERT INTO tblLocationFacility (FacilityTypeID, Description) VALUES (3, 'Technology');
+INSERT INTO tblLocationFacilityContent (LocationCode, FacilityTypeID, LanguageCode, Content, idx) VALUES ('HK1', 2, 1, 'Four meeting rooms with video conferencing.', 1);
+INSERT INTO tblTransport (TransportID, Description) VALUES (1, 'Airport');
+INSERT INTO tblTransport (TransportID, Description) VALUES (2, 'Trains');
+INSERT INTO tblLocationTransport (LocationCode, TransportID) VALUES ('HK1', 2);
+INSERT INTO tblLocationTransportContent (LocationCode, TransportID, Title, Content, LanguageCode) VALUES ('HK1', 2, 'MTR', 'Two minutes from Central station.', 1);
 INSERT INTO tblVirtualSite (SiteID, LocationCode, IsPrimary) VALUES ('HK001', 'HK1', 1);
 GO
 
--- Virtual products (ItemID matches the MELDATIX price rows), smart office, business service, files
-INSERT INTO tblVirtualProduct (ProductCode, Description, ItemID, OfferExtension) VALUES (1, 'Virtual Office', 'VO', 1);
-INSERT INTO tblVirtualProduct (ProductCode, Description, ItemID, OfferExtension) VALUES (2, 'Meeting Room', 'MR', 0);
-INSERT INTO tblVirtualProductContent (ProductCode, LanguageCode, ProductName, VersionNo) VALUES (1, 1, 'Virtual Office', 2);
-INSERT INTO tblVirtualProductContent (ProductCode, LanguageCode, ProductName, VersionNo) VALUES (2, 1, 'Meeting Room', 2);
+-- Virtual products (ProductCode is 003_WebContentLib's ProductType; ItemID matches the MELDATIX price
+-- rows), with their names in product versions 1 (the web site's) and 2 (the editor's); smart office,
+-- business service, a corporate governance file.
+INSERT INTO tblVirtualProduct (ProductCode, Description, ItemID, OfferExtension) VALUES (5, 'Business Address', 'ADDR', 1);
+INSERT INTO tblVirtualProduct (ProductCode, Description, ItemID, OfferExtension) VALUES (12, 'Meeting Room', 'MR', 0);
+INSERT INTO tblVirtualProduct (ProductCode, Description, ItemID, OfferExtension) VALUES (14, 'Virtual Platinum', 'VP', 1);
+INSERT INTO tblVirtualProductContent (ProductCode, LanguageCode, ProductName, VersionNo) VALUES (5, 1, 'Business Address', 1);
+INSERT INTO tblVirtualProductContent (ProductCode, LanguageCode, ProductName, VersionNo) VALUES (12, 1, 'Meeting Room', 1);
+INSERT INTO tblVirtualProductContent (ProductCode, LanguageCode, ProductName, VersionNo) VALUES (14, 1, 'Virtual Platinum', 1);
+INSERT INTO tblVirtualProductContent (ProductCode, LanguageCode, ProductName, VersionNo) VALUES (5, 1, 'Business Address', 2);
+INSERT INTO tblVirtualProductContent (ProductCode, LanguageCode, ProductName, VersionNo) VALUES (12, 1, 'Meeting Room', 2);
+INSERT INTO tblVirtualProductContent (ProductCode, LanguageCode, ProductName, VersionNo) VALUES (14, 1, 'Virtual Platinum', 2);
 
 SET IDENTITY_INSERT tblSmartOffice ON;
 INSERT INTO tblSmartOffice (SOProductID, ProductName, ImageFileName, Idx, ServiceID) VALUES (1, 'Smart Office', 'smartoffice.jpg', 1, NULL);
@@ -757,7 +767,7 @@ INSERT INTO tblBusinessService (BSProductID, ServiceName, ImageFileName, Idx) VA
 SET IDENTITY_INSERT tblBusinessService OFF;
 INSERT INTO tblBusinessServiceContent (BSProductID, LanguageCode, Content, Title, ImageAltTag, DomainCode) VALUES (1, 1, 'Typing, filing and call answering.', 'Secretarial Services', 'Secretarial Services', 1);
 
-INSERT INTO tblCorporateGovFile (ContentType, idx, Filename, Description, IsHTML) VALUES (1, 1, 'annual-report.pdf', 'Annual Report', 0);
+INSERT INTO tblCorporateGovFile (ContentType, idx, Filename, Description, IsHTML) VALUES (2, 1, 'annual-report.pdf', 'Annual Report', 0);
 GO
 
 -- Web-site content for domain 1 in English: a page with its content and a tab, a module with content,
