@@ -120,7 +120,7 @@ Public Class WebContentDBTests
     <Fact>
     Public Sub GetPricingDataSetForSeededCity()
         Dim ds As ProductPriceDataSet = CType(NewDB().GetPricingDataSet("HKHK", "HKD"), ProductPriceDataSet)
-        Assert.Equal(2, ds.tblProductPrice.Rows.Count)
+        Assert.Equal(3, ds.tblProductPrice.Rows.Count)
         Assert.Equal(1, ds.tblSuitePrice.Rows.Count)
         Assert.True(ds.tblSiteDefaultDepositRule.Rows.Count > 0 AndAlso ds.tblSiteCustomDepositRule.Rows.Count > 0)
     End Sub
