@@ -29,6 +29,12 @@ Public Class WebContentLibTests
         End Function
     End Class
 
+    ' An empty cache folder: other tests' sites leave their cache files in the same program folder.
+    Private Shared Sub EmptyCacheDir()
+        If Directory.Exists(CacheDir) Then Directory.Delete(CacheDir, True)
+        Directory.CreateDirectory(CacheDir)
+    End Sub
+
     Private Shared Function RunSite() As String
         Dim setup As New AppDomainSetup With {.ApplicationBase = TestDir}
         Dim d As AppDomain = AppDomain.CreateDomain("site", Nothing, setup)
@@ -47,7 +53,7 @@ Public Class WebContentLibTests
 
     <Fact>
     Public Sub SiteReadsNewestCacheFileAndDropsOlder()
-        Directory.CreateDirectory(CacheDir)
+        EmptyCacheDir()
         Try
             Call New WebContentDBLib.LocationDataSet().WriteXml(Path.Combine(CacheDir, "Locations1.xml"), XmlWriteMode.WriteSchema)
             WriteSmartOffices("SmartOffice7.xml", "Newer")
@@ -64,7 +70,7 @@ Public Class WebContentLibTests
 
     <Fact>
     Public Sub SiteWithoutCacheFileMustReachTheService()
-        Directory.CreateDirectory(CacheDir)
+        EmptyCacheDir()
         Try
             Assert.Equal("WebException", RunSite())
         Finally

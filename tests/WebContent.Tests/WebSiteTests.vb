@@ -67,15 +67,15 @@ Public Class WebSiteTests
 
     <Fact>
     Public Sub PricingForSeededCity()
-        ' SRV_MELDATIX seed: site HK001 of HK1 in HKHK, VO 1200 (discount rate 0.15, deposit 1200),
+        ' SRV_MELDATIX seed: site HK001 of HK1 in HKHK, VP 1200 (discount rate 0.15, deposit 1200),
         ' MR 450 (task timer offset 0.9), default deposit 2400.
         Dim m As ContentsManager = NewManager()
         Dim hk1 As Location = m.GetLocationByCode("HK1")
-        Assert.Equal("Virtual Office", m.GetProduct(ProductType.VO).Description)
-        Assert.Equal("1,200", m.GetLocationPrice(hk1, ProductType.VO))
-        Assert.Equal("180", m.GetDiscountPrice("HK1", ProductType.VO))
-        Assert.Equal("405", m.GetDiscountPrice("HK1", ProductType.MR))
-        Assert.Equal("1,200", m.GetCustomDeposit(hk1, ProductType.VO))
+        Assert.Equal("Virtual Platinum", m.GetProduct(ProductType.VirutalPlutimun).Description)
+        Assert.Equal("1,200", m.GetLocationPrice(hk1, ProductType.VirutalPlutimun))
+        Assert.Equal("180", m.GetDiscountPrice("HK1", ProductType.VirutalPlutimun))
+        Assert.Equal("405", m.GetDiscountPrice("HK1", ProductType.MeetingRoom))
+        Assert.Equal("1,200", m.GetCustomDeposit(hk1, ProductType.VirutalPlutimun))
         Assert.Equal("2,400", m.GetDefaultDeposit(hk1))
     End Sub
 
@@ -101,7 +101,7 @@ Public Class WebSiteTests
 
     <Fact>
     Public Sub CorporateGovernanceFiles()
-        Dim files As ArrayList = NewManager().GetCorporateGovFiles(CorpGovContentType.MarketAnnouncements)
+        Dim files As ArrayList = NewManager().GetCorporateGovFiles(CorpGovContentType.AnnualReports)
         Assert.Equal("Annual Report", CType(files(0), CorporateGovFile).Description)
         Assert.Equal("http://download.example/ENG/CorpGovFile/annual-report.pdf", CType(files(0), CorporateGovFile).DownloadFilePath)
     End Sub
