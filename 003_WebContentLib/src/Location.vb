@@ -1042,7 +1042,7 @@ Public Class Location
         Dim aRow As WebContentDBLib.LocationDataSet.tblLocationFacilityContentRow = MyLocationDataSet.tblLocationFacilityContent.NewtblLocationFacilityContentRow
         aRow.Content = Content
         aRow.FacilityTypeID = FacilityType.FacilityTypeID
-        aRow.idx = GetNextOrderIndex(FacilityType, LanguageCode)
+        aRow.idx = GetNextOrderIndex(FacilityType, Language.LanguageCode)
         aRow.LanguageCode = Language.LanguageCode
         aRow.LocationCode = LocationCode
         MyLocationDataSet.tblLocationFacilityContent.Rows.Add(aRow)

@@ -34,7 +34,7 @@ Public Class LocationContent
     End Property
     <System.ComponentModel.Browsable(False)> Public ReadOnly Property DomainCode() As Integer
         Get
-            Return _DomainCode
+            Return _Row.DomainCode
         End Get
     End Property
     ''' <summary>

@@ -22,14 +22,7 @@ Module Globals
         Application.SetCompatibleTextRenderingDefault(False)
 
         MyUserProfile = New ValbeRel.Log.UserProfile(Application.ProductName)
-        Try
-            ' The constructor already loads the domains from the web service.
-            theSystem = New WebContentSystem
-        Catch ex As Exception
-            LogErr(ex.ToString)
-            MessageBox.Show("Could not connect to CMS Web Service." & vbCrLf & ex.Message, "Failed to start CMS", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Exit Sub
-        End Try
+        theSystem = New WebContentSystem
 
         Dim frm As New frmLogin
         frm.ShowLogin()
