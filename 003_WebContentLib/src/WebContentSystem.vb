@@ -186,10 +186,9 @@ Public Class WebContentSystem
             End If
             Me._MyCMSData.Merge(MyWebService.GetOTIISCMSUserDataSet)
             ' Unlike MyCMSData, this fetches and merges on every read, into the same dataset that
-            ' MyCMSData caches. AcceptChanges then marks all CMS rows unchanged, including edits
-            ' made earlier and not yet saved, so those edits drop out of SaveChanges and
-            ' HasChanges.
-            Me._MyCMSData.AcceptChanges()
+            ' MyCMSData caches. Only the merged user rows are accepted: unsaved CMS edits stay
+            ' pending for SaveChanges.
+            Me._MyCMSData.view_OTIISCMSUser.AcceptChanges()
 
             Return Me._MyCMSData
         End Get
@@ -1917,10 +1916,6 @@ Public Class WebContentSystem
         For i As Integer = 0 To drs.Length - 1
             drUserOnDomain = DirectCast(drs(i), CMSDataSet.tblUserOnDomainRow)
             drUserOnDomain.Delete()
-            ' AcceptChanges right after Delete drops the row from the CMS dataset at once. It also
-            ' marks every other pending CMS change as unchanged. After this, SaveChanges and
-            ' HasChanges no longer see this delete or any earlier unsaved CMS edit.
-            Me.MyCMSData.AcceptChanges()
         Next
     End Sub
     Public Function GetAllUserOnDomain(Optional ByVal UserName As String = "", Optional ByVal DomainCode As Integer = 0) As DataView
@@ -1944,7 +1939,7 @@ Public Class WebContentSystem
     End Function
     Public Function GetUserOnDomain(ByVal UserName As String, ByVal DomainCode As Integer) As UserOnDomain
         Dim drUserOnDomain As CMSDataSet.tblUserOnDomainRow
-        For Each drUserOnDomain In Me.MyCMSData.tblUserOnDomain.Rows()
+        For Each drUserOnDomain In Me.MyCMSData.tblUserOnDomain.Select()
             If drUserOnDomain.UserName = UserName And _
             DomainCode = drUserOnDomain.DomainCode Then
                 Return New UserOnDomain(drUserOnDomain)

@@ -154,7 +154,7 @@ Public Class frmCMSUser
             DomainDataView.AllowEdit = True
             Dim i As Integer
             If Not DomainDataView.Table.Columns.Contains("Accessible") Then
-                DomainDataView.Table.Columns.Add("Accessible")
+                DomainDataView.Table.Columns.Add("Accessible", GetType(Boolean))
             Else
                 ' The column already exists, so every row is cleared first and only domains found
                 ' for this user end up ticked.

@@ -63,10 +63,10 @@ Public Class frmModule
             MODDataView = theSystem.GetAllModuleOnDomain(MyModuleTemplate.ModuleID, 0)
 
             DomainDataView.AllowEdit = True
-            ' A column added this way holds strings, so ticks arrive as "True" or "False" text.
+            ' A Boolean column, so the check boxes show the ticks (Mono shows none for text).
             ' Readers compare ToString.ToLower with "true" to accept both strings and Booleans.
             If Not DomainDataView.Table.Columns.Contains("Included") Then
-                DomainDataView.Table.Columns.Add("Included")
+                DomainDataView.Table.Columns.Add("Included", GetType(Boolean))
             Else
                 ' A column left from an earlier load is cleared first, so only this module's
                 ' domains end up ticked.
@@ -88,7 +88,9 @@ Public Class frmModule
         End If
 
         bsModuleOnDomain.DataSource = DomainDataView
-        dgModuleOnDomain.DataSource = bsModuleOnDomain
+        ' Bound to the view itself: under Mono a grid already shown does not bind its columns
+        ' when only its BindingSource changes.
+        dgModuleOnDomain.DataSource = DomainDataView
 
         ToolStripStatusLabel1.Text = "No of Data:" & DomainDataView.Count
     End Sub

@@ -111,6 +111,7 @@ Public Class frmPageContent
             If CurrentMode = Mode.Add Then
                 Globals.theSystem.AddPageContent(MyPageTemplate, MyLanguage, MyWebDomain, txtPageContentDesc.Text.Trim, txtPageTitle.Text.Trim, txtMetaKeywords.Text.Trim, txtMetaContent.Text.Trim, txtHeaderDescription.Text.Trim, txtLinkText.Text.Trim, txtSEOName.Text.Trim, txtPostBackURL.Text.Trim, txtFooterDescription.Text.Trim)
             Else
+                MyPageContent.PageContentDescription = txtPageContentDesc.Text.Trim
                 MyPageContent.PageTitle = txtPageTitle.Text.Trim
                 MyPageContent.MetaKeywords = txtMetaKeywords.Text.Trim
                 MyPageContent.MetaContent = txtMetaContent.Text.Trim

@@ -37,6 +37,7 @@ Public Class frmSelectBusinessServiceContent
 
 	Private Sub LoadDataView()
 		theView = theSystem.GetAllBusinessServiceContents(SelectedLanguage, SelectedWebDomain)
+		bsBusinessServiceContent.Filter = theView.RowFilter ' Mono's BindingSource would clear the view's filter
 		bsBusinessServiceContent.DataSource = theView
 		dgBusinessServiceContent.DataSource = bsBusinessServiceContent
 		ToolStripStatusLabel1.Text = "No of Data:" & theView.Count

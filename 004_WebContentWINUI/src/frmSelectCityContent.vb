@@ -67,6 +67,7 @@ Public Class frmSelectCityContent
         Else
             theView = SelectedCity.GetAllCityContents(SelectedLanguage)
         End If
+        bsCountryContent.Filter = theView.RowFilter ' Mono's BindingSource would clear the view's filter
         bsCountryContent.DataSource = theView
 
         dgCityContent.DataSource = bsCountryContent

@@ -36,6 +36,7 @@ Public Class frmSelectCityOnDomain
 
         theDataView = theSystem.GetCityOnDomainList(Me.SelectedDomain, SelectedLanguage)
 
+        bsCityOnDomain.Filter = theDataView.RowFilter ' Mono's BindingSource would clear the view's filter
         bsCityOnDomain.DataSource = theDataView
         dgCityOnDomain.DataSource = bsCityOnDomain
         ' For example, 12 rows shows "No of Data:12".

@@ -51,6 +51,7 @@ Public Class frmSelectCorporateGovFile
             End If
         End If
 
+        bsCorpGoveFiles.Filter = theView.RowFilter ' Mono's BindingSource would clear the view's filter
         bsCorpGoveFiles.DataSource = theView
         dgGovFile.DataSource = bsCorpGoveFiles
         ' For twelve rows this shows "No of Data:12".

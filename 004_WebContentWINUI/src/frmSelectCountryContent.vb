@@ -54,6 +54,7 @@ Public Class frmSelectCountryContent
             theView = SelectedCountry.GetAllCountryContents(SelectedLanguage)
         End If
 
+        bsCountryContent.Filter = theView.RowFilter ' Mono's BindingSource would clear the view's filter
         bsCountryContent.DataSource = theView
         dgCountryContent.DataSource = bsCountryContent
 

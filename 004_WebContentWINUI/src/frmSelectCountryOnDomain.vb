@@ -109,6 +109,7 @@ Public Class frmSelectCountryOnDomain
         End If
 
         theDataView = theSystem.GetCountryOnDomainList(Me.SelectedDomain, Me.SelectedLanguage)
+        Me.bsCountryOnDomain.Filter = theDataView.RowFilter ' Mono's BindingSource would clear the view's filter
         Me.bsCountryOnDomain.DataSource = theDataView
         Me.dgCountryOnDomain.DataSource = Me.bsCountryOnDomain
         ToolStripStatusLabel1.Text = "No of Data:" & theDataView.Count

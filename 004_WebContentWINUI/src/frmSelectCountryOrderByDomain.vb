@@ -36,6 +36,7 @@ Public Class frmSelectCountryOrderByDomain
 
     Private Sub LoadDataView()
         theView = theSystem.GetCountryOrderByDomainList(SelectedWebDomain)
+        bsCOByDomain.Filter = theView.RowFilter ' Mono's BindingSource would clear the view's filter
         bsCOByDomain.DataSource = theView
         dgCOByDomain.DataSource = bsCOByDomain
         ToolStripStatusLabel1.Text = "No of Country:" & theView.Count

@@ -42,6 +42,7 @@ Public Class frmSelectDataVersion
 
         ' Only versions created on or after midnight six months before today are listed.
         theView = theSystem.GetAllDataVersionList(Today.AddMonths(-6), theDomain.DomainCode)
+        bsDataVersion.Filter = theView.RowFilter ' Mono's BindingSource would clear the view's filter
         bsDataVersion.DataSource = theView
         dgDataVersion.DataSource = bsDataVersion
         ToolStripStatusLabel1.Text = "No of Data:" & theView.Count

@@ -38,6 +38,7 @@ Public Class frmSelectFixedMeta
     Private Sub LoadDataView()
         ' With no domains, SelectedWebDomain is Nothing and is passed on as is.
         MetaDataView = theSystem.GetAllFixedMetaData(SelectedWebDomain)
+        bsFixedMetaData.Filter = MetaDataView.RowFilter ' Mono's BindingSource would clear the view's filter
         bsFixedMetaData.DataSource = MetaDataView
         dgFixedMetaData.DataSource = bsFixedMetaData
         ToolStripStatusLabel1.Text = "No of Data:" & MetaDataView.Count

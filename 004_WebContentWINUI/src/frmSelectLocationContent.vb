@@ -229,6 +229,7 @@ Public Class frmSelectLocationContent
         ' domain.
         btnAdd.Enabled = Not (SelectedLocation Is Nothing OrElse Not SelectedLocation.GetLocationContent(SelectedLanguage, SelectedWebDomain.DomainCode) Is Nothing)
 
+        bsLocationContent.Filter = theView.RowFilter ' Mono's BindingSource would clear the view's filter
         bsLocationContent.DataSource = theView
         dgLocation.DataSource = bsLocationContent
         ' For example, "No of Location Content:3".

@@ -22,6 +22,7 @@ Public Class frmSelectLocationOnDomain
         Else
             LODDataView = theSystem.GetLocationOnDomainList(Nothing)
         End If
+        bsLocationOnDomain.Filter = LODDataView.RowFilter ' Mono's BindingSource would clear the view's filter
         bsLocationOnDomain.DataSource = LODDataView
         dgLocationOnDomain.DataSource = bsLocationOnDomain
         ToolStripStatusLabel1.Text = "No of Data:" & LODDataView.Count

@@ -253,6 +253,7 @@ Public Class frmSelectLocationTransport
             btnAdd.Enabled = False
         End If
 
+        bsLocationTransportContent.Filter = LocationTransportDataView.RowFilter ' Mono's BindingSource would clear the view's filter
         bsLocationTransportContent.DataSource = LocationTransportDataView
 
         dgLocationTransContent.DataSource = bsLocationTransportContent

@@ -95,6 +95,7 @@ Public Class frmSelectNews
             cboWebDomain.Focus()
         Else
             NewsDataView = theSystem.GetAllNews(SelectedLanguage, SelectedDomain)
+            bsNews.Filter = NewsDataView.RowFilter ' Mono's BindingSource would clear the view's filter
             bsNews.DataSource = NewsDataView
             dgNews.DataSource = bsNews
             ToolStripStatusLabel1.Text = "No of Data:" & NewsDataView.Count

@@ -75,6 +75,7 @@ Public Class frmSelectPageContent
             Else
                 PageContentDataView = SelectedPage.GetAllPageContents(SelectedLanguage, SelectedDomain)
             End If
+            bsPageContent.Filter = PageContentDataView.RowFilter ' Mono's BindingSource would clear the view's filter
             bsPageContent.DataSource = PageContentDataView
             dgPageContent.DataSource = bsPageContent
             ToolStripStatusLabel1.Text = "No of Data:" & PageContentDataView.Count

@@ -42,6 +42,7 @@ Public Class frmSelectPageFooterOnDomain
         ' ValidateEntry must run first because SelectedPage is Nothing when no page is chosen, and
         ' PageID would then throw.
         PageFooterOnDomainView = Globals.theSystem.GetFooterOnDomainContent(SelectedPage.PageID)
+        bsPageFooterOnDomain.Filter = PageFooterOnDomainView.RowFilter ' Mono's BindingSource would clear the view's filter
         bsPageFooterOnDomain.DataSource = PageFooterOnDomainView
         dgPageFooterOnDomain.DataSource = bsPageFooterOnDomain
 
@@ -57,7 +58,7 @@ Public Class frmSelectPageFooterOnDomain
         Dim oPage As WebContentLib.PageTemplate
 
         'Load page list to user
-        For Each oPage In Globals.theSystem.PageTemplateList
+        For Each oPage In Globals.theSystem.PageFooterOnDomainList
             cboPage.Items.Add(oPage.Description)
         Next
 

@@ -45,6 +45,7 @@ Public Class frmSelectProductContent
         If cboVersion.SelectedIndex <= -1 AndAlso cboLanguage.SelectedIndex <= -1 Then Return
         ' Version is passed as the item text here, but as a number when adding.
         ProductContentDataView = Globals.theSystem.GetAllProductContents(SelectedLanguage, cboVersion.SelectedItem.ToString)
+        bsProductContent.Filter = ProductContentDataView.RowFilter ' Mono's BindingSource would clear the view's filter
         bsProductContent.DataSource = ProductContentDataView
         dgProductContent.DataSource = bsProductContent
         Me.ToolStripStatusLabel1.Text = "No of Data:" + CStr(ProductContentDataView.Count)

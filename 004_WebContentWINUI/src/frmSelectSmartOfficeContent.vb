@@ -33,6 +33,7 @@ Public Class frmSelectSmartOfficeContent
     End Sub
     Private Sub LoadDataView()
         SOContentDataView = theSystem.GetAllSmartOfficeContents(SelectedLanguage, SelectedWebDomain)
+        bsSmartOfficeContent.Filter = SOContentDataView.RowFilter ' Mono's BindingSource would clear the view's filter
         bsSmartOfficeContent.DataSource = SOContentDataView
         dgSmartOfficeContent.DataSource = bsSmartOfficeContent
         ' For example, twelve matching rows show "No of Data:12".

@@ -183,6 +183,7 @@ Public Class frmSelectTabContent
         Else
             TabContentDataView = theSystem.GetAllTabContents(SelectedLanguage, SelectedDomain, SelectedPage, SelectedTab)
 
+            bsTabContent.Filter = TabContentDataView.RowFilter ' Mono's BindingSource would clear the view's filter
             bsTabContent.DataSource = TabContentDataView
             dgTabContent.DataSource = bsTabContent
 
