@@ -9,10 +9,6 @@ Imports WebContentWINUI
 <Collection("WinForms")>
 Public Class ContentWindowTests
 
-    Private Shared Function SignIn() As WebContentSystem
-        Return TestServices.SignedInSystem()
-    End Function
-
     ' The one row of the view (narrowed further by filter) that a select window's grid would hand on.
     Private Shared Function Only(ByVal view As DataView, Optional ByVal filter As String = "") As DataRowView
         If filter <> "" Then view.RowFilter = If(view.RowFilter = "", filter, view.RowFilter & " AND " & filter)
@@ -20,20 +16,9 @@ Public Class ContentWindowTests
         Return view(0)
     End Function
 
-    Private Shared Function Unique(ByVal prefix As String) As String
-        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 20)
-    End Function
-
-    ' A rejected entry leaves the window open with the reason in its status bar.
-    Private Shared Sub AssertRejected(ByVal f As Form, ByVal status As ToolStripStatusLabel, ByVal message As String)
-        Assert.False(f.IsDisposed)
-        Assert.Equal(message, status.Text)
-        f.Dispose()
-    End Sub
-
     <Fact>
     Public Sub PageAddedAndEditedThroughItsWindow()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim name As String = Unique("page")
         Dim f As New frmPage
         f.ShowAdd()
@@ -56,7 +41,7 @@ Public Class ContentWindowTests
 
     <Fact>
     Public Sub PageWithoutNameIsRejected()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim count As Integer = sys.GetAllPages().Count
         Dim f As New frmPage
         f.ShowAdd()
@@ -68,7 +53,7 @@ Public Class ContentWindowTests
 
     <Fact>
     Public Sub TabAddedAndEditedThroughItsWindow()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim page As PageTemplate = CType(sys.PageTemplateList(0), PageTemplate)
         Dim desc As String = Unique("tab")
         Dim f As New frmTab
@@ -96,7 +81,7 @@ Public Class ContentWindowTests
 
     <Fact>
     Public Sub TabWithoutLinkedPageIsRejected()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim page As PageTemplate = CType(sys.PageTemplateList(0), PageTemplate)
         Dim count As Integer = sys.GetAllTab(page).Count
         Dim f As New frmTab
@@ -109,7 +94,7 @@ Public Class ContentWindowTests
 
     <Fact>
     Public Sub ModuleContentAddedAndEditedThroughItsWindow()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         ' A new item of the seeded module 1, so the content added below does not exist yet.
         Dim itemName As String = Unique("item")
         sys.AddModuleItem(New ModuleTemplate(Only(sys.GetAllModule(), "ModuleID = 1")), itemName)
@@ -138,7 +123,7 @@ Public Class ContentWindowTests
 
     <Fact>
     Public Sub ModuleContentWithoutContentIsRejected()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim mdl As New ModuleTemplate(Only(sys.GetAllModule(), "ModuleID = 1"))
         Dim item As New ModuleItem(Only(sys.GetAllModuleItem(mdl), "ModuleItemID = 1"))
         Dim lang As Language = CType(sys.LanguageList(1), Language)
@@ -153,7 +138,7 @@ Public Class ContentWindowTests
 
     <Fact>
     Public Sub NewsAddedAndEditedThroughItsWindow()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim lang As Language = CType(sys.LanguageList(0), Language)
         Dim nextIdx As Integer = sys.GetNextNewsIndex(sys.CurrentDomain.DomainCode, lang.LanguageCode)
         Dim name As String = Unique("news")
@@ -181,7 +166,7 @@ Public Class ContentWindowTests
 
     <Fact>
     Public Sub NewsWithoutTitleIsRejected()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim lang As Language = CType(sys.LanguageList(0), Language)
         Dim count As Integer = sys.GetAllNews(lang, sys.CurrentDomain).Count
         Dim f As New frmNews
@@ -195,7 +180,7 @@ Public Class ContentWindowTests
 
     <Fact>
     Public Sub FixedMetaDataAddedAndEditedThroughItsWindow()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim name As String = Unique("meta")
         Dim f As New frmFixedMetaData
         f.ShowAdd(sys.CurrentDomain)
@@ -219,7 +204,7 @@ Public Class ContentWindowTests
 
     <Fact>
     Public Sub FixedMetaDataWithoutContentIsRejected()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim count As Integer = sys.GetAllFixedMetaData(sys.CurrentDomain).Count
         Dim f As New frmFixedMetaData
         f.ShowAdd(sys.CurrentDomain)

@@ -9,14 +9,6 @@ Imports WebContentWINUI
 <Collection("WinForms")>
 Public Class ExistingWindowTests
 
-    Private Shared Function SignIn() As WebContentSystem
-        Return TestServices.SignedInSystem()
-    End Function
-
-    Private Shared Function Unique(ByVal prefix As String) As String
-        Return prefix & "-" & Guid.NewGuid().ToString("N").Substring(0, 12)
-    End Function
-
     ' The one row of the view with the given text in the given column (a fresh filter).
     Private Shared Function Find(ByVal view As DataView, ByVal column As String, ByVal text As Object) As DataRowView
         view.RowFilter = If(view.RowFilter = "", "", "(" & view.RowFilter & ") AND ") & column & " = '" & CStr(text) & "'"
@@ -24,16 +16,10 @@ Public Class ExistingWindowTests
         Return view(0)
     End Function
 
-    ' OK on an accepted entry: the window writes it and closes itself.
-    Private Shared Sub Accept(ByVal f As Form, ByVal ok As Button)
-        ok.PerformClick()
-        Assert.True(f.IsDisposed)
-    End Sub
-
     ' A new page (AddPage saves it), as the page list of a fresh sign-in holds it.
     Private Shared Function NewPage(ByVal name As String) As PageTemplate
-        SignIn().AddPage(name, name)
-        Return SignIn().PageTemplateList.Cast(Of PageTemplate).Single(Function(p) p.PageName = name)
+        SignedInSystem().AddPage(name, name)
+        Return SignedInSystem().PageTemplateList.Cast(Of PageTemplate).Single(Function(p) p.PageName = name)
     End Function
 
     Private Shared Function Lang(ByVal i As Integer) As Language
@@ -83,7 +69,7 @@ Public Class ExistingWindowTests
         Accept(f, f.btnOK)
         Globals.theSystem.SaveChanges()
 
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim e As New frmPageContent
         e.ShowEdit(New PageContent(Find(sys.GetAllPageContents(Lang(0), Domain(1)), "PageID", page.PageID)))
         Assert.Equal("title", e.txtPageTitle.Text)
@@ -101,7 +87,7 @@ Public Class ExistingWindowTests
     Public Sub TabContentAdded()
         Dim page As PageTemplate = NewPage(Unique("tc"))
         Globals.theSystem.AddTab(page, "tab", page, True)
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim f As New frmTabContent
         f.ShowAdd(CType(sys.TabListByPage(page)(0), Tab), Lang(0), Domain(1))
         f.txtTabContentTabName.Text = "tab name"
@@ -117,7 +103,7 @@ Public Class ExistingWindowTests
 
     <Fact>
     Public Sub ModuleAddedOnADomain()
-        SignIn()
+        SignedInSystem()
         Dim name As String = Unique("mod")
         Dim f As New frmModule
         f.ShowAdd()
@@ -145,7 +131,7 @@ Public Class ExistingWindowTests
         Accept(f, f.btnOK)
         Globals.theSystem.SaveChanges()
 
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim row As DataRowView = Find(sys.GetFooterOnDomainContent(page.PageID), "LinkDescription", "footer")
         Assert.Equal(2, CInt(row("DomainCode")))
         Call New PageFooterOnDomain(row).Delete() ' as frmSelectPageFooterOnDomain's Remove does
@@ -155,7 +141,7 @@ Public Class ExistingWindowTests
 
     <Fact>
     Public Sub CorporateGovFileAdded()
-        SignIn()
+        SignedInSystem()
         Dim name As String = Unique("cg")
         Dim f As New frmCorporateGovFile
         f.ShowAdd()
@@ -172,7 +158,7 @@ Public Class ExistingWindowTests
 
     <Fact>
     Public Sub CountryContentEdited()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim row As DataRowView = Find(sys.GetAllCountryContents(Lang(0)), "CountryCode", "HK")
         Dim seeded As String = CStr(row("TitleTag"))
         Dim f As New frmCountryContent
@@ -184,7 +170,7 @@ Public Class ExistingWindowTests
         Try
             Assert.Equal(edited, Find(New WebContentSystem().GetAllCountryContents(Lang(0)), "CountryCode", "HK")("TitleTag"))
         Finally
-            sys = SignIn()
+            sys = SignedInSystem()
             Dim content As New CountryContent(Find(sys.GetAllCountryContents(Lang(0)), "CountryCode", "HK"))
             content.TitleTag = seeded
             sys.SaveChanges()
@@ -193,7 +179,7 @@ Public Class ExistingWindowTests
 
     <Fact>
     Public Sub CityOnDomainEdited()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim row As DataRowView = Find(sys.GetCityOnDomainList(Domain(0), Lang(0)), "CityCode", "HKHK")
         Dim seeded As String = CStr(row("LinkDescription"))
         Dim f As New frmCityOnDomain
@@ -206,7 +192,7 @@ Public Class ExistingWindowTests
         Try
             Assert.Equal(edited, Find(New WebContentSystem().GetCityOnDomainList(Domain(0), Lang(0)), "CityCode", "HKHK")("LinkDescription"))
         Finally
-            sys = SignIn()
+            sys = SignedInSystem()
             Dim city As New CityOnDomain(Find(sys.GetCityOnDomainList(Domain(0), Lang(0)), "CityCode", "HKHK"))
             city.LinkDescription = seeded
             sys.SaveChanges()
@@ -215,7 +201,7 @@ Public Class ExistingWindowTests
 
     <Fact>
     Public Sub LocationTransportAdded()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim airport As Transport = CType(sys.TransportList(0), Transport)
         Dim title As String = Unique("tr")
         Dim f As New frmLocationTransportContent
@@ -225,7 +211,7 @@ Public Class ExistingWindowTests
         Accept(f, f.btnOK)
         sys.SaveChanges()
 
-        sys = SignIn()
+        sys = SignedInSystem()
         Dim back As DataRowView = Find(sys.GetLocation("HK1").GetAllTransportContents(airport, Lang(1)), "Title", title)
         Assert.Equal("By airport express.", back("Content"))
         back.Row.Delete() ' one content per location, transport and language: leave none for the next run
@@ -234,7 +220,7 @@ Public Class ExistingWindowTests
 
     ' Ticks or unticks Product > Virtual Product for the group in frmSecurity and saves.
     Private Shared Sub SetPermission(ByVal group As String, ByVal granted As Boolean)
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim f As New frmSecurity
         f.ShowSecurityMenu()
         f.cboSecurityGroup.SelectedIndex = f.cboSecurityGroup.Items.IndexOf(group)
@@ -248,10 +234,10 @@ Public Class ExistingWindowTests
     <Fact>
     Public Sub MenuPermissionGrantedAndRemoved()
         Dim name As String = Unique("sg")
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         sys.AddSecurityGroup(name, "test group")
         sys.SaveChanges()
-        Dim id As Integer = SignIn().SecurityGroupList.Cast(Of SecurityGroup).Single(Function(g) g.SecurityGroupname = name).SecurityGroupID
+        Dim id As Integer = SignedInSystem().SecurityGroupList.Cast(Of SecurityGroup).Single(Function(g) g.SecurityGroupname = name).SecurityGroupID
 
         SetPermission(name, True)
         Dim back As New WebContentSystem
@@ -264,7 +250,7 @@ Public Class ExistingWindowTests
 
     <Fact>
     Public Sub CMSUserAddedWithItsDomains()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim f As New frmCMSUser
         f.ShowAdd(CType(sys.SecurityGroupList(1), SecurityGroup))
         ' Search: the picker lists the OTIIS users; filtered to "edi" it holds only the seeded editor.
@@ -293,13 +279,13 @@ Public Class ExistingWindowTests
     ' accepted every pending CMS change, and its delete never reached the service).
     <Fact>
     Public Sub CMSUserEditedKeepsGroupWhenADomainIsRemoved()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         sys.AddCMSUser("editor", CType(sys.SecurityGroupList(0), SecurityGroup))
         sys.AddUserOnDomain("editor", 1)
         sys.AddUserOnDomain("editor", 2)
         sys.SaveChanges()
         Try
-            sys = SignIn()
+            sys = SignedInSystem()
             sys.GetCMSUser("admin") ' as the sign-in leaves it
             sys.GetAllOTIISCMSUser() ' as the main window's CMS Users entry does
             Dim f As New frmCMSUser
@@ -319,7 +305,7 @@ Public Class ExistingWindowTests
 
     ' The editor is no CMS user again for the next run: its domain access removed, then itself.
     Private Shared Sub RemoveEditor()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         sys.RemoveUserOnDomain("editor", 1)
         sys.RemoveUserOnDomain("editor", 2)
         sys.SaveChanges()
@@ -347,7 +333,7 @@ Public Class ExistingWindowTests
         WithModal(AddressOf Yes, Sub() c.btnSelect.PerformClick())
         Dim main As New Form With {.IsMdiContainer = True}
         Try
-            sys = SignIn()
+            sys = SignedInSystem()
             Assert.Equal(v0 + 1, LastVersion(sys, 2))
             Dim content As New PageContent(Find(sys.GetAllPageContents(Lang(0), Domain(1)), "PageID", page.PageID))
             content.PageTitle = "edited"
@@ -368,7 +354,7 @@ Public Class ExistingWindowTests
 
     <Fact>
     Public Sub ContentCopiedToAnotherLanguage()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         ' Domain 1 from English to Chinese: no other test writes there. The window copies only into a
         ' target that holds no content yet (CheckContentExist False), so a second run leaves it as it is.
         Dim had As Boolean = sys.CheckContentExist(1, 2)

@@ -14,13 +14,6 @@ Public Class PlaceWindowTests
         Return "+852 " & New Random().Next(1000000, 9999999)
     End Function
 
-    ' A rejected entry leaves the window open with the reason in its status bar.
-    Private Shared Sub AssertRejected(ByVal f As Form, ByVal status As ToolStripStatusLabel, ByVal message As String)
-        Assert.False(f.IsDisposed)
-        Assert.Equal(message, status.Text)
-        f.Dispose()
-    End Sub
-
     <Fact>
     Public Sub CountryEditedThroughItsWindow()
         Dim sys As WebContentSystem = TestServices.SignedInSystem()

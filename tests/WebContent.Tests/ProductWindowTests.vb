@@ -8,27 +8,12 @@ Imports WebContentWINUI
 <Collection("WinForms")>
 Public Class ProductWindowTests
 
-    ' The editor's state after the sign-in: a fresh WebContentSystem in Globals.theSystem.
-    Private Shared Function SignIn() As WebContentSystem
-        Return TestServices.SignedInSystem()
-    End Function
-
-    Private Shared Function Unique(ByVal prefix As String) As String
-        Return prefix & "-" & Guid.NewGuid().ToString("N").Substring(0, 12)
-    End Function
-
     ' The one row of the view with the given text in the given column (a fresh filter).
     Private Shared Function Find(ByVal view As DataView, ByVal column As String, ByVal text As String) As DataRowView
         view.RowFilter = column & " = '" & text & "'"
         Assert.Equal(1, view.Count)
         Return view(0)
     End Function
-
-    ' OK on an accepted entry: the window writes it and closes itself.
-    Private Shared Sub Accept(ByVal f As Form, ByVal ok As Button)
-        ok.PerformClick()
-        Assert.True(f.IsDisposed)
-    End Sub
 
     ' OK on an entry the window must turn down: it stays open and gives the reason.
     Private Shared Sub Rejects(ByVal f As Form, ByVal ok As Button, ByVal status As ToolStripStatusLabel, ByVal reason As String)
@@ -43,7 +28,7 @@ Public Class ProductWindowTests
 
     <Fact>
     Public Sub ProductAddedAndEdited()
-        SignIn()
+        SignedInSystem()
         Dim name As String = Unique("vp")
         Dim f As New frmProduct
         f.ShowAdd()
@@ -51,7 +36,7 @@ Public Class ProductWindowTests
         f.txtDescription.Text = name
         Accept(f, f.btnOK)
 
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim e As New frmProduct
         e.ShowEdit(New VirtualProduct(Find(sys.GetAllProducts, "Description", name)))
         Assert.Equal("T12", e.txtItemID.Text)
@@ -65,7 +50,7 @@ Public Class ProductWindowTests
 
     <Fact>
     Public Sub ProductWithoutDescriptionIsRejected()
-        SignIn()
+        SignedInSystem()
         Dim f As New frmProduct
         f.ShowAdd()
         f.txtItemID.Text = "T12"
@@ -74,7 +59,7 @@ Public Class ProductWindowTests
 
     <Fact>
     Public Sub ProductContentAddedAndEdited()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim product As String = Unique("vpc")
         sys.AddVirtualProduct("", product)
         Dim lang As Language = CType(sys.LanguageList(0), Language)
@@ -85,7 +70,7 @@ Public Class ProductWindowTests
         Accept(f, f.btnOK)
         sys.SaveChanges()
 
-        sys = SignIn()
+        sys = SignedInSystem()
         Dim e As New frmProductContent
         e.ShowEdit(New VirtualProductContent(Find(sys.GetAllProductContents(lang, "2"), "ProductName", product & " name")))
         Assert.Equal(product, e.cboProduct.Text)
@@ -99,7 +84,7 @@ Public Class ProductWindowTests
 
     <Fact>
     Public Sub ProductContentWithoutProductIsRejected()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim f As New frmProductContent
         f.ShowAdd(CType(sys.LanguageList(0), Language), 1)
         f.txtProductName.Text = "no product"
@@ -108,7 +93,7 @@ Public Class ProductWindowTests
 
     <Fact>
     Public Sub SmartOfficeAddedAndEdited()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim name As String = Unique("so")
         Dim idx As Integer = sys.GetNextSOIndex
         Dim f As New frmSmartOffice
@@ -117,7 +102,7 @@ Public Class ProductWindowTests
         f.txtImageFileName.Text = "so.jpg"
         Accept(f, f.btnOK)
 
-        sys = SignIn()
+        sys = SignedInSystem()
         Dim e As New frmSmartOffice
         e.ShowEdit(New SmartOffice(Find(sys.GetAllSmartOffice, "ProductName", name)))
         Assert.Equal(idx, CInt(e.cboIndex.SelectedItem))
@@ -132,7 +117,7 @@ Public Class ProductWindowTests
 
     <Fact>
     Public Sub SmartOfficeWithoutImageIsRejected()
-        SignIn()
+        SignedInSystem()
         Dim f As New frmSmartOffice
         f.ShowAdd()
         f.txtProductName.Text = "no image"
@@ -141,7 +126,7 @@ Public Class ProductWindowTests
 
     <Fact>
     Public Sub SmartOfficeContentAddedAndEdited()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim name As String = Unique("soc")
         sys.AddSmartOffice(name, "soc.jpg", sys.GetNextSOIndex)
         Dim lang As Language = CType(sys.LanguageList(0), Language)
@@ -155,7 +140,7 @@ Public Class ProductWindowTests
         Accept(f, f.btnOK)
         sys.SaveChanges()
 
-        sys = SignIn()
+        sys = SignedInSystem()
         Dim e As New frmSmartOfficeContent
         e.ShowEdit(New SmartOfficeContent(Find(sys.GetAllSmartOfficeContents(lang), "Title", name)))
         Assert.Equal(dom.Description, e.lblWebDomain.Text)
@@ -168,7 +153,7 @@ Public Class ProductWindowTests
 
     <Fact>
     Public Sub SmartOfficeContentWithoutSmartOfficeIsRejected()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim f As New frmSmartOfficeContent
         f.ShowAdd(CType(sys.LanguageList(0), Language), CType(sys.WebDomainList(0), WebDomain))
         f.txtTitle.Text = "no smart office"
@@ -177,7 +162,7 @@ Public Class ProductWindowTests
 
     <Fact>
     Public Sub BusinessServiceAddedAndEdited()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim name As String = Unique("bs")
         Dim f As New frmBusinessService
         f.ShowAdd()
@@ -185,7 +170,7 @@ Public Class ProductWindowTests
         f.txtImageFileName.Text = "bs.jpg"
         Accept(f, f.btnOK)
 
-        sys = SignIn()
+        sys = SignedInSystem()
         Dim e As New frmBusinessService
         e.ShowEdit(New BusinessService(Find(sys.GetAllBusinessService, "ServiceName", name)))
         e.txtServiceName.Text = name & "e"
@@ -197,7 +182,7 @@ Public Class ProductWindowTests
 
     <Fact>
     Public Sub BusinessServiceWithoutNameIsRejected()
-        SignIn()
+        SignedInSystem()
         Dim f As New frmBusinessService
         f.ShowAdd()
         f.txtImageFileName.Text = "bs.jpg"
@@ -206,11 +191,11 @@ Public Class ProductWindowTests
 
     <Fact>
     Public Sub BusinessServiceContentAddedAndEdited()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim name As String = Unique("bsc")
         sys.AddBusinessService(sys.GetNextBSIndex, name, "bsc.jpg")
         ' A fresh sign-in, so the service list holds the service with the ID the service gave it.
-        sys = SignIn()
+        sys = SignedInSystem()
         Dim lang As Language = CType(sys.LanguageList(0), Language)
         Dim dom As WebDomain = CType(sys.WebDomainList(0), WebDomain)
         Dim f As New frmBusinessServiceContent
@@ -222,7 +207,7 @@ Public Class ProductWindowTests
         Accept(f, f.btnOK)
         sys.SaveChanges()
 
-        sys = SignIn()
+        sys = SignedInSystem()
         Dim e As New frmBusinessServiceContent
         e.ShowEdit(New BusinessServiceContent(Find(sys.GetAllBusinessServiceContents(lang, dom), "Title", name)))
         Assert.Equal(name, e.cboBusinessService.Text)
@@ -237,7 +222,7 @@ Public Class ProductWindowTests
 
     <Fact>
     Public Sub BusinessServiceContentWithoutTitleIsRejected()
-        Dim sys As WebContentSystem = SignIn()
+        Dim sys As WebContentSystem = SignedInSystem()
         Dim f As New frmBusinessServiceContent
         f.ShowAdd(CType(sys.LanguageList(0), Language), CType(sys.WebDomainList(0), WebDomain))
         f.cboBusinessService.SelectedIndex = 1
