@@ -9,13 +9,6 @@ Imports WebContentWINUI
 <Collection("WinForms")>
 Public Class ExistingWindowTests
 
-    ' The one row of the view with the given text in the given column (a fresh filter).
-    Private Shared Function Find(ByVal view As DataView, ByVal column As String, ByVal text As Object) As DataRowView
-        view.RowFilter = If(view.RowFilter = "", "", "(" & view.RowFilter & ") AND ") & column & " = '" & CStr(text) & "'"
-        Assert.Equal(1, view.Count)
-        Return view(0)
-    End Function
-
     ' A new page (AddPage saves it), as the page list of a fresh sign-in holds it.
     Private Shared Function NewPage(ByVal name As String) As PageTemplate
         SignedInSystem().AddPage(name, name)

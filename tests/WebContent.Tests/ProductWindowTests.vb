@@ -8,24 +8,6 @@ Imports WebContentWINUI
 <Collection("WinForms")>
 Public Class ProductWindowTests
 
-    ' The one row of the view with the given text in the given column (a fresh filter).
-    Private Shared Function Find(ByVal view As DataView, ByVal column As String, ByVal text As String) As DataRowView
-        view.RowFilter = column & " = '" & text & "'"
-        Assert.Equal(1, view.Count)
-        Return view(0)
-    End Function
-
-    ' OK on an entry the window must turn down: it stays open and gives the reason.
-    Private Shared Sub Rejects(ByVal f As Form, ByVal ok As Button, ByVal status As ToolStripStatusLabel, ByVal reason As String)
-        Try
-            ok.PerformClick()
-            Assert.False(f.IsDisposed)
-            Assert.Equal(reason, status.Text)
-        Finally
-            f.Dispose()
-        End Try
-    End Sub
-
     <Fact>
     Public Sub ProductAddedAndEdited()
         SignedInSystem()
@@ -54,7 +36,8 @@ Public Class ProductWindowTests
         Dim f As New frmProduct
         f.ShowAdd()
         f.txtItemID.Text = "T12"
-        Rejects(f, f.btnOK, f.ToolStripStatusLabel1, "Please enter Description")
+        f.btnOK.PerformClick()
+        AssertRejected(f, f.ToolStripStatusLabel1, "Please enter Description")
     End Sub
 
     <Fact>
@@ -88,7 +71,8 @@ Public Class ProductWindowTests
         Dim f As New frmProductContent
         f.ShowAdd(CType(sys.LanguageList(0), Language), 1)
         f.txtProductName.Text = "no product"
-        Rejects(f, f.btnOK, f.ToolStripStatusLabel1, "Please select Product")
+        f.btnOK.PerformClick()
+        AssertRejected(f, f.ToolStripStatusLabel1, "Please select Product")
     End Sub
 
     <Fact>
@@ -121,7 +105,8 @@ Public Class ProductWindowTests
         Dim f As New frmSmartOffice
         f.ShowAdd()
         f.txtProductName.Text = "no image"
-        Rejects(f, f.btnOK, f.ToolStripStatusLabel1, "Please enter Image File Name")
+        f.btnOK.PerformClick()
+        AssertRejected(f, f.ToolStripStatusLabel1, "Please enter Image File Name")
     End Sub
 
     <Fact>
@@ -157,7 +142,8 @@ Public Class ProductWindowTests
         Dim f As New frmSmartOfficeContent
         f.ShowAdd(CType(sys.LanguageList(0), Language), CType(sys.WebDomainList(0), WebDomain))
         f.txtTitle.Text = "no smart office"
-        Rejects(f, f.btnOK, f.ToolStripStatusLabel1, "Please select Smart Office")
+        f.btnOK.PerformClick()
+        AssertRejected(f, f.ToolStripStatusLabel1, "Please select Smart Office")
     End Sub
 
     <Fact>
@@ -186,7 +172,8 @@ Public Class ProductWindowTests
         Dim f As New frmBusinessService
         f.ShowAdd()
         f.txtImageFileName.Text = "bs.jpg"
-        Rejects(f, f.btnOK, f.ToolStripStatusLabel1, "Please enter Service Name")
+        f.btnOK.PerformClick()
+        AssertRejected(f, f.ToolStripStatusLabel1, "Please enter Service Name")
     End Sub
 
     <Fact>
@@ -227,7 +214,8 @@ Public Class ProductWindowTests
         f.ShowAdd(CType(sys.LanguageList(0), Language), CType(sys.WebDomainList(0), WebDomain))
         f.cboBusinessService.SelectedIndex = 1
         f.txtContent.Text = "no title"
-        Rejects(f, f.btnOK, f.ToolStripStatusLabel1, "Please enter Title")
+        f.btnOK.PerformClick()
+        AssertRejected(f, f.ToolStripStatusLabel1, "Please enter Title")
     End Sub
 
 End Class

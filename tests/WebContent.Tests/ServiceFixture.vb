@@ -15,6 +15,13 @@ Public Module TestServices
         Return prefix & "-" & Guid.NewGuid().ToString("N").Substring(0, 12)
     End Function
 
+    ' The one row of the view with the given text in the given column (within its own filter).
+    Public Function Find(ByVal view As DataView, ByVal column As String, ByVal text As Object) As DataRowView
+        view.RowFilter = If(view.RowFilter = "", "", "(" & view.RowFilter & ") AND ") & column & " = '" & CStr(text) & "'"
+        Assert.Equal(1, view.Count)
+        Return view(0)
+    End Function
+
     ' OK on an accepted entry: the window writes it and closes itself.
     Public Sub Accept(ByVal f As Form, ByVal ok As Button)
         ok.PerformClick()
