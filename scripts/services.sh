@@ -2,7 +2,7 @@
 # Starts or stops the services the editor and the tests use, all on 127.0.0.1:
 #   the SQL Server stand-in (stubs/SqlServer, port 1433, databases fresh in run/db on each start),
 #   nginx (port 8080, host/nginx.conf) in front of mono-fastcgi-server4 (port 9000) hosting 005_WebContentWebService
-#   and, under /example, the example web site (examples/WebSite),
+#   and, under /example, the example web site (examples/WebSite, its cache folder Contents/ cleared on each start),
 #   the mail sink (python3-aiosmtpd, port 2525, mail kept as a Maildir in run/mail).
 # Builds nothing: build the solution first (dotnet build WebContent.sln).
 # Usage: scripts/services.sh start|stop
@@ -54,7 +54,7 @@ stop() {
 
 start() {
     stop
-    rm -rf "$RUN/db" "$RUN/mail"
+    rm -rf "$RUN/db" "$RUN/mail" "$ROOT/examples/WebSite/Contents"
     mkdir -p "$RUN/db" "$RUN/nginx-tmp"
     local rc=0
 

@@ -10,8 +10,8 @@ Public Class FixedMetaData
         End Get
         Set(ByVal Value As String)
             ' Writes only on a real change, so rebinding the same value does not mark the row
-            ' modified.
-            If _Row.Name <> Value Then _Row.Name = Value
+            ' modified. EndEdit commits the write when a grid has left the row in an edit of its own.
+            If _Row.Name <> Value Then _Row.Name = Value : _Row.EndEdit()
         End Set
     End Property
 
@@ -20,7 +20,7 @@ Public Class FixedMetaData
             Return _Row.Content
         End Get
         Set(ByVal Value As String)
-            If _Row.Content <> Value Then _Row.Content = Value
+            If _Row.Content <> Value Then _Row.Content = Value : _Row.EndEdit()
         End Set
     End Property
 

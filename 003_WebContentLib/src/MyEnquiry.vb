@@ -403,6 +403,7 @@ Public Class MyEnquiry
         Dim Index As Integer
         For Each MyProduct In MyServices
             If MyProduct.ProductCode = ProductCode Then
+                MyEnquiryDataSet.tblMyProduct.FindByRefNoProductCode(RefNo, ProductCode).Delete()
                 MyServices.RemoveAt(Index)
                 Exit Sub
             End If
@@ -418,6 +419,7 @@ Public Class MyEnquiry
         Dim Index As Integer
         For Each MyLocation In MyLocations
             If MyLocation.LocationCode = LocationCode Then
+                MyEnquiryDataSet.tblMyLocation.FindByRefNoLocationCode(RefNo, LocationCode).Delete()
                 MyLocations.RemoveAt(Index)
                 Exit Sub
             End If

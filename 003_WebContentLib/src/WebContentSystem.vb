@@ -523,9 +523,7 @@ Public Class WebContentSystem
                 Me._PageFooterOnDomainList = New ArrayList
 
                 For Each dr As ContentDataSet.tblPageRow In Me.MyContents.tblPage.Rows()
-                    ' ArrayList.Contains compares boxed values with Equals, so a page matches only
-                    ' when dr.PageID boxes as the same type as these Integer entries.
-                    If Not Me.PageWithoutFooter.Contains(dr.PageID) Then
+                    If Not Me.PageWithoutFooter.Contains(CInt(dr.PageID)) Then
                         Me._PageFooterOnDomainList.Add(New PageTemplate(dr))
                     End If
                 Next

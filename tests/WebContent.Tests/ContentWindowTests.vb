@@ -202,6 +202,25 @@ Public Class ContentWindowTests
         Assert.Equal("edited", Only(sys.GetAllFixedMetaData(sys.CurrentDomain), "Name = '" & name & "'")("Content"))
     End Sub
 
+    ' frmSelectFixedMeta's grid, when a cell edit ends, writes the cell back through the row's view and
+    ' so leaves the row in an edit of its own; the window's edit must still be saved.
+    <Fact>
+    Public Sub FixedMetaDataEditedWhileTheGridHoldsTheRowIsSaved()
+        Dim sys As WebContentSystem = SignedInSystem()
+        Dim name As String = Unique("meta")
+        sys.AddFixedMetaData(sys.CurrentDomain, name, "added")
+        sys.SaveChanges()
+        Dim row As DataRowView = Only(sys.GetAllFixedMetaData(sys.CurrentDomain), "Name = '" & name & "'")
+        row.BeginEdit()
+        System.ComponentModel.TypeDescriptor.GetProperties(row)("Content").SetValue(row, "added")
+        Dim e As New frmFixedMetaData
+        e.ShowEdit(New FixedMetaData(row))
+        e.txtContent.Text = "edited"
+        Accept(e, e.btnOK)
+        sys.SaveChanges()
+        Assert.Equal("edited", Only(New WebContentSystem().GetAllFixedMetaData(sys.CurrentDomain), "Name = '" & name & "'")("Content"))
+    End Sub
+
     <Fact>
     Public Sub FixedMetaDataWithoutContentIsRejected()
         Dim sys As WebContentSystem = SignedInSystem()

@@ -132,6 +132,18 @@ Public Class ExistingWindowTests
         Assert.Equal(0, New WebContentSystem().GetFooterOnDomainContent(page.PageID).Count)
     End Sub
 
+    ' The page footer window offers no page that WebContentSystem lists as without a footer.
+    <Fact>
+    Public Sub FooterWindowLeavesOutPagesWithoutFooter()
+        NewPage(Unique("nf")) ' page 1 is seeded, so page 2 exists from the first page added
+        Dim f As New frmSelectPageFooterOnDomain
+        f.ShowAllPageFooterOnDomain()
+        For Each p As PageTemplate In Globals.theSystem.PageTemplateList
+            Assert.Equal(Not {2, 3, 4, 6, 10, 11, 16, 18}.Contains(p.PageID), f.cboPage.Items.Contains(p.Description))
+        Next
+        f.Dispose()
+    End Sub
+
     <Fact>
     Public Sub CorporateGovFileAdded()
         SignedInSystem()

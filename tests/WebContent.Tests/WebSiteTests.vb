@@ -99,6 +99,33 @@ Public Class WebSiteTests
         Assert.Equal(1, MailsNaming(name, "Book a Tour", "TourDateDesc: 07/03/2030", "TourTimeDesc: 14:30"))
     End Sub
 
+    ' A selection removed before the save leaves no row in the saved enquiry.
+    <Fact>
+    Public Sub RemovedSelectionsAreNotSaved()
+        Dim m As ContentsManager = NewManager()
+        Dim name As String = "web" & Guid.NewGuid.ToString("N")
+        Dim enquiry As New MyEnquiry(1, LanguageCode.ENG)
+        enquiry.Firstname = name : enquiry.Lastname = "MyEnquiry" : enquiry.Email = "e@example.com"
+        enquiry.AddMyService(m.GetProduct(ProductType.Address), "address")
+        enquiry.AddMyService(m.GetProduct(ProductType.MeetingRoom), "meeting-room")
+        enquiry.AddMyLocation(m.GetLocationByCode("HK1"), "central-tower")
+        enquiry.RemoveSelection(CType(enquiry.MyServices(1), IMySelection))
+        enquiry.RemoveSelection(CType(enquiry.MyLocations(0), IMySelection))
+        enquiry.SaveEnquiry("sales@localhost")
+        Dim saved As String = ""
+        Using c As New SqlClient.SqlConnection("Data Source=127.0.0.1,1433;Initial Catalog=SRV_WEB;User ID=webcontent;Password=webcontent")
+            c.Open()
+            For Each table As String In {"tblMyProduct", "tblMyLocation"}
+                Dim cmd As New SqlClient.SqlCommand("SELECT * FROM " & table & " WHERE RefNo IN (SELECT RefNo FROM tblEnquiry WHERE Firstname = @name)", c)
+                cmd.Parameters.AddWithValue("@name", name)
+                Using r As SqlClient.SqlDataReader = cmd.ExecuteReader()
+                    While r.Read() : saved &= table & ":" & r(1).ToString & ";" : End While
+                End Using
+            Next
+        End Using
+        Assert.Equal("tblMyProduct:5;", saved)
+    End Sub
+
     <Fact>
     Public Sub CorporateGovernanceFiles()
         Dim files As ArrayList = NewManager().GetCorporateGovFiles(CorpGovContentType.AnnualReports)
