@@ -113,7 +113,7 @@ Public Class WebSiteTests
         enquiry.RemoveSelection(CType(enquiry.MyLocations(0), IMySelection))
         enquiry.SaveEnquiry("sales@localhost")
         Dim saved As String = ""
-        Using c As New SqlClient.SqlConnection("Data Source=127.0.0.1,1433;Initial Catalog=SRV_WEB;User ID=webcontent;Password=webcontent")
+        Using c As New SqlClient.SqlConnection(WebContentDBTests.WebConnection)
             c.Open()
             For Each table As String In {"tblMyProduct", "tblMyLocation"}
                 Dim cmd As New SqlClient.SqlCommand("SELECT * FROM " & table & " WHERE RefNo IN (SELECT RefNo FROM tblEnquiry WHERE Firstname = @name)", c)
