@@ -119,16 +119,14 @@ Public Class frmCopyWebContent
         Try
             If MessageBox.Show(String.Format("Are you sure you wish to copy all content from {0} in {1} to {2} in {3}?", _
                                              SelectedFromDomain.Description, SelectedFromLanguage.Description, SelectedToDomain.Description, SelectedToLanguage.Description), "Copy Content", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
-                ' The copy runs only when CheckContentExist returns False and the user accepts the
-                ' overwrite prompt. A True result ends with no copy and no status message.
-                If Not theSystem.CheckContentExist(SelectedToDomain.DomainCode, CInt(SelectedToLanguage.LanguageCode)) Then
-                    If MessageBox.Show("The Web Contents have already existed in the system. Are you sure you want to overwrite them?", "CopyContent", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
-                        If Not theSystem.CopyDomainContent(SelectedFromDomain.DomainCode, SelectedToDomain.DomainCode, CInt(SelectedFromLanguage.LanguageCode), CInt(SelectedToLanguage.LanguageCode)) Then
-                            ToolStripStatusLabel1.Text = "Cannot Copy"
-                            Exit Sub
-                        Else
-                            ToolStripStatusLabel1.Text = "All contents are copied, please refresh data."
-                        End If
+                ' An empty target is copied straight away; one that holds content only after the overwrite prompt.
+                If Not theSystem.CheckContentExist(SelectedToDomain.DomainCode, CInt(SelectedToLanguage.LanguageCode)) OrElse _
+                   MessageBox.Show("The Web Contents have already existed in the system. Are you sure you want to overwrite them?", "CopyContent", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
+                    If Not theSystem.CopyDomainContent(SelectedFromDomain.DomainCode, SelectedToDomain.DomainCode, CInt(SelectedFromLanguage.LanguageCode), CInt(SelectedToLanguage.LanguageCode)) Then
+                        ToolStripStatusLabel1.Text = "Cannot Copy"
+                        Exit Sub
+                    Else
+                        ToolStripStatusLabel1.Text = "All contents are copied, please refresh data."
                     End If
                 End If
             End If

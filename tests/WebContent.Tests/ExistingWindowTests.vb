@@ -360,22 +360,30 @@ Public Class ExistingWindowTests
     <Fact>
     Public Sub ContentCopiedToAnotherLanguage()
         Dim sys As WebContentSystem = SignedInSystem()
-        ' Domain 1 from English to Chinese: no other test writes there. The window copies only into a
-        ' target that holds no content yet (CheckContentExist False), so a second run leaves it as it is.
-        Dim had As Boolean = sys.CheckContentExist(1, 2)
+        ' Domain 1 from English to Chinese: no other test writes there. The second run copies onto the
+        ' first run's content (the overwrite prompt answered Yes), after a change to the source page.
+        Dim source As New PageContent(Find(sys.GetAllPageContents(Lang(0), Domain(0)), "PageID", 1))
+        Dim changed As String = Unique("copied")
         Dim f As New frmCopyWebContent
         f.ShowDomainAndLanguage()
         f.cboFromDomain.SelectedIndex = 0
         f.cboToDomain.SelectedIndex = 0
         f.cboToLanguage.SelectedIndex = 1
         f.chkNewLanguage.Checked = True
-        f.ToolStripStatusLabel1.Text = String.Empty
-        WithModal(AddressOf Yes, Sub() f.btnOK.PerformClick())
-        Assert.Equal(If(had, "", "All contents are copied, please refresh data."), f.ToolStripStatusLabel1.Text)
-        f.Dispose()
-
-        Dim back As DataRowView = Find(New WebContentSystem().GetAllPageContents(Lang(1), Domain(0)), "PageID", 1)
-        Assert.Equal("Serviced Offices", back("PageTitle"))
+        Try
+            For Each title As String In {"Serviced Offices", changed}
+                source.PageTitle = title
+                sys.SaveChanges()
+                f.ToolStripStatusLabel1.Text = String.Empty
+                WithModal(AddressOf Yes, Sub() f.btnOK.PerformClick())
+                Assert.Equal("All contents are copied, please refresh data.", f.ToolStripStatusLabel1.Text)
+                Assert.Equal(title, Find(New WebContentSystem().GetAllPageContents(Lang(1), Domain(0)), "PageID", 1)("PageTitle"))
+            Next
+        Finally
+            f.Dispose()
+            source.PageTitle = "Serviced Offices"
+            sys.SaveChanges()
+        End Try
     End Sub
 
 End Class
