@@ -613,6 +613,7 @@ Public Class WebContentDB
 
     Public Sub CommitContentData(ByVal DomainCode As Int32, ByVal Comment As String, Optional ByVal VersionNo As Int32 = 2)
         Dim cmd As SqlCommand, p As SqlParameter, tran As SqlTransaction = Nothing
+        Dim cmds As New System.Collections.Generic.List(Of SqlCommand)
         Try
             ' 1-Get New Version No
             Dim v As Int32 = GetContentDataVersion(DomainCode, CacheType.Contents) + 1
@@ -685,18 +686,22 @@ Public Class WebContentDB
                 ' Add Comment
                 p = New SqlParameter("@Comment", Comment)
                 cmd.Parameters.Add(p)
-                ' Save Increamented Version and New Update Content
-                If Not MyConnection.State = ConnectionState.Open Then MyConnection.Open()
-                ' start sql transaction
-                tran = MyConnection.BeginTransaction
-                cmd.Transaction = tran
-                cmd.ExecuteNonQuery()
-                cmd.Transaction.Commit()
-                cmd.Connection.Close()
+                cmds.Add(cmd)
             Next
+            ' Save Increamented Version and New Update Content
+            If Not MyConnection.State = ConnectionState.Open Then MyConnection.Open()
+            ' start sql transaction
+            tran = MyConnection.BeginTransaction
+            For Each c As SqlCommand In cmds
+                c.Transaction = tran
+                c.ExecuteNonQuery()
+            Next
+            tran.Commit()
         Catch ex As Exception
-            RollBackTransaction(tran, ex)
+            If tran IsNot Nothing Then RollBackTransaction(tran, ex)
             Throw ex
+        Finally
+            MyConnection.Close()
         End Try
     End Sub
 
@@ -734,8 +739,11 @@ Public Class WebContentDB
         p.Value = DomainCode
         DestCmd.Parameters.Add(p)
         If Not MyConnection.State = ConnectionState.Open Then MyConnection.Open()
-        DestCmd.ExecuteNonQuery()
-        DestCmd.Connection.Close()
+        Try
+            DestCmd.ExecuteNonQuery()
+        Finally
+            DestCmd.Connection.Close()
+        End Try
         Return
     End Sub
 
