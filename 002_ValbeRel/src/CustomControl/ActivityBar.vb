@@ -87,6 +87,8 @@ Partial Public Class ActivityBar
         path.AddArc(0, Me.Height - 5, 4, 4, 90, 90)
         path.AddArc(0, 0, 4, 4, 180, 90)
         pe.Graphics.DrawPath(pen, path)
+        path.Dispose()
+        pen.Dispose()
 
     End Sub
 
