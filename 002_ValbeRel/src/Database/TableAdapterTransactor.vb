@@ -227,7 +227,10 @@ Public Class TableAdapterTransactor
             ' connection is closed in every case.
             Me._trans.Commit()
         Catch e As Exception
-            Me._trans.Rollback()
+            Try
+                Me._trans.Rollback()
+            Catch
+            End Try
             Throw e
         Finally
             If Me.MyConnection.State = ConnectionState.Open Then
