@@ -23,7 +23,7 @@ Public Class IdleDetector
 #Region "Declarations"
     Private WH_MOUSE As Integer
     Private hookproc As CallBack
-    Private Shared hHook As Integer = 0
+    Private hHook As Integer = 0
 #End Region
 
 #Region "New"
@@ -55,7 +55,7 @@ Public Class IdleDetector
         'Gets the Thread and puts the hook into it
         Try
             hookproc = AddressOf MouseHookProc
-            hHook = SetWindowsHookEx(WH_MOUSE, hookproc, CType(IntPtr.Zero, IntPtr), Threading.Thread.CurrentThread.ManagedThreadId)
+            hHook = SetWindowsHookEx(WH_MOUSE, hookproc, CType(IntPtr.Zero, IntPtr), AppDomain.GetCurrentThreadId())
         Catch ex As Exception
             'Error Hooking Windows
         End Try
