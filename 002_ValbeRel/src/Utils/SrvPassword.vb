@@ -64,7 +64,7 @@ Public Class SrvPassword
         'Setup individual character parameters
         For i As Integer = 0 To length - 1
             Dim randRange As Integer() = GetRandParam(Rand)
-            elements(i) = ChrW(Rand.Next(randRange(0), randRange(1)))
+            elements(i) = ChrW(Rand.Next(randRange(0), randRange(1) + 1))
         Next
 
         'Put all elemets in array as one password string
