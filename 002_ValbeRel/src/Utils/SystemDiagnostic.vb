@@ -279,7 +279,7 @@ Namespace Utils
 				' WMI reports bytes. Dividing twice by 1024 and rounding up gives megabytes, so
 				' 17,000,000,000 bytes becomes 16213.
 				_TotalPhysicalMemory = CStr(Math.Ceiling(CDec(objMgmt.Item("totalphysicalmemory").ToString) / 1024 / 1024))
-				_LogOnUser = objMgmt.Item("Username").ToString
+				_LogOnUser = Convert.ToString(objMgmt.Item("Username"))
 				_DomainName = objMgmt.Item("Domain").ToString
 			Next
 
@@ -304,7 +304,7 @@ Namespace Utils
 				_OSName = Li(0)
 				_PatitionInfo = Li(2)
 				_OSVersion = objMgmt.Item("version").ToString
-				_ServicePack = objMgmt.Item("CSDVersion").ToString
+				_ServicePack = CStr(objMgmt.Item("CSDVersion"))
 				_ComputerName = objMgmt.Item("csname").ToString
 				_WindowsDir = objMgmt.Item("windowsdirectory").ToString
 				_AvailablePhysicalMemory = objMgmt.Item("FreePhysicalMemory").ToString
@@ -357,6 +357,7 @@ Namespace Utils
 
 				myWebReq = Net.WebRequest.Create(New Uri(l_URL))
 				myWebResp = myWebReq.GetResponse
+				myWebResp.Close()
 				Return "Internet Connection has been found-"
 
 			Catch ex As Exception
