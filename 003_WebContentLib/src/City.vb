@@ -245,8 +245,7 @@ Public Class City
     ''' </summary>
     Public Function GetAllLocationContents(ByVal Language As WebContentLib.Language, ByVal DomainCode As Integer) As DataView
         Dim LocSQL As String = String.Empty
-        ' With no locations the prefix stays empty, so the filter is on language and domain alone
-        ' and matches every location.
+        ' With no locations the prefix is a condition that is never true, so the view is empty.
         If Me.Locations.Count > 0 Then
             LocSQL = "LocationCode in ("
             For Each loc As WebContentLib.Location In Me.Locations
@@ -255,6 +254,8 @@ Public Class City
             ' Left drops the trailing ", ". For locations A1 and B2 the prefix becomes
             ' "LocationCode in ('A1', 'B2') AND ".
             LocSQL = Left(LocSQL, LocSQL.Length - 2) & ") AND "
+        Else
+            LocSQL = "1=0 AND "
         End If
 
         GetAllLocationContents = New DataView(MyLocationData.tblLocationContent)
@@ -273,6 +274,8 @@ Public Class City
                 LocSQL &= "'" & loc.LocationCode & "', "
             Next
             LocSQL = Left(LocSQL, LocSQL.Length - 2) & ") AND "
+        Else
+            LocSQL = "1=0 AND "
         End If
 
         GetAllTransportContents = New DataView(MyLocationData.tblLocationTransportContent)
@@ -290,6 +293,8 @@ Public Class City
                 LocSQL &= "'" & loc.LocationCode & "', "
             Next
             LocSQL = Left(LocSQL, LocSQL.Length - 2) & ") AND "
+        Else
+            LocSQL = "1=0 AND "
         End If
 
         GetAllTransportContents = New DataView(MyLocationData.tblLocationTransportContent)
