@@ -454,7 +454,7 @@ Public Class ContentsManager
             Dim Row As ProductPriceDataSet.tblProductPriceRow = Prices(i)
             If Row.LocationCode = LocationCode AndAlso _
             Not Row.IsItemIDNull AndAlso _
-                GetProductType(Row.ItemID) = ProductType.VirutalPlutimun Then
+                GetProductType(Row.ItemID) = ProductType Then
                 If Not Row.IsTaxRateNull Then
                     ' TaxRate is a percentage, while ServiceTaxRate is a multiplier whose product
                     ' is rounded to whole units. With Price 1000, TaxRate 5 and ServiceTaxRate
