@@ -153,6 +153,7 @@ Public Class Country
     Private Sub ResetLanguage()
         _DefaultCity = Nothing
         _LocationList = Nothing
+        _MyOfficeLoc = Nothing
         _MyCityList = Nothing
     End Sub
 
@@ -545,9 +546,11 @@ Public Class Country
                 CityFilter &= "'" & aCity.CityCode & "', "
             Next
             ' Drops the trailing ", " and closes the list, e.g. cities A and B give "CityCode in
-            ' ('A', 'B') AND LanguageCode=1". With no cities the filter is on language alone, so
-            ' rows for every city match.
+            ' ('A', 'B') AND LanguageCode=1". With no cities the filter is never true, so no rows
+            ' match.
             CityFilter = Microsoft.VisualBasic.Left(CityFilter, CityFilter.Length - 2) & ") AND "
+        Else
+            CityFilter = "1=0 AND "
         End If
         Dim Result As New DataView(Me.MyLocationData.tblCityContent)
         Result.AllowDelete = False : Result.AllowEdit = False : Result.AllowNew = False
@@ -578,7 +581,7 @@ Public Class Country
 
     Public Function GetAllLocationContents(ByVal Language As Language, ByVal DomainCode As Int32) As DataView
         Dim LocationFilter As String = String.Empty
-        If Me.Cities.Count > 0 Then
+        If Me.Locations.Count > 0 Then
             LocationFilter = "LocationCode in ("
             Dim aCity As City
             For Each aCity In Cities
@@ -590,6 +593,8 @@ Public Class Country
             ' Trimmed the same way as the city list. The filter also requires the given domain
             ' code.
             LocationFilter = Microsoft.VisualBasic.Left(LocationFilter, LocationFilter.Length - 2) & ") AND "
+        Else
+            LocationFilter = "1=0 AND "
         End If
         Dim Result As New DataView(Me.MyLocationData.tblLocationContent)
         Result.AllowDelete = False : Result.AllowEdit = False : Result.AllowNew = False
