@@ -153,7 +153,7 @@ Module Globals
         ElseIf CacheType = CacheType.SmartOffice Then
             Return Val(Strings.Right(FileName, FileName.Length - CacheType.SmartOffice.ToString.Length))
         Else
-
+            Return Val(Strings.Right(FileName, FileName.Length - CacheType.ToString.Length))
         End If
     End Function
 
@@ -355,8 +355,9 @@ Module Globals
                 If Not IsContentVersionUptoDate(DomainCode, CacheType.Products) Then
                     RefreshCacheData(CacheType.Products, DomainCode)
                 End If
-                _MyProducts = New WebContentDBLib.ProductDataSet
-                _MyProducts.ReadXml(ProductContentFilePath, XmlReadMode.ReadSchema)
+                Dim products As New WebContentDBLib.ProductDataSet
+                products.ReadXml(ProductContentFilePath, XmlReadMode.ReadSchema)
+                _MyProducts = products
             End If
             Return _MyProducts
         End Get
@@ -372,8 +373,9 @@ Module Globals
             If _MyLanguage Is Nothing Then
                 Dim ds As DataSet
                 ds = MyWebService.GetLanguageList
-                _MyLanguage = New ContentDataSet
-                _MyLanguage.Merge(ds, False)
+                Dim languages As New ContentDataSet
+                languages.Merge(ds, False)
+                _MyLanguage = languages
             End If
             Return _MyLanguage
         End Get
