@@ -57,21 +57,25 @@ Public Class LocationContentManager
     End Property
     Public ReadOnly Property IntPhoneNumber() As String
         Get
+            If MyLocation Is Nothing Then Return String.Empty
             Return MyLocation.IntPhoneNumber
         End Get
     End Property
     Public ReadOnly Property LocalPhoneNumber() As String
         Get
+            If MyLocation Is Nothing Then Return String.Empty
             Return MyLocation.LocalPhoneNumber
         End Get
     End Property
     Public ReadOnly Property IntFaxNumber() As String
         Get
+            If MyLocation Is Nothing Then Return String.Empty
             Return MyLocation.IntFaxNumber
         End Get
     End Property
     Public ReadOnly Property LocalFaxNumber() As String
         Get
+            If MyLocation Is Nothing Then Return String.Empty
             Return MyLocation.LocalFaxNumber
         End Get
     End Property
@@ -283,6 +287,7 @@ Public Class LocationContentManager
     Public Function GetAllTransportList(ByVal LanguageCode As LanguageCode) As ArrayList
         Dim lst As New ArrayList
 
+        If MyLocation Is Nothing Then Return lst
         Dim aRow As LocationDataSet.tblLocationTransportRow
         For Each aRow In MyLocation.GetDataRow.GettblLocationTransportRows
             Dim bRow As LocationDataSet.tblLocationTransportContentRow
