@@ -41,6 +41,12 @@ Public Class LogFunction
             sw.Close()
 
         Catch ex As Exception
+            If sw IsNot Nothing Then
+                Try
+                    sw.Dispose()
+                Catch
+                End Try
+            End If
             ' If logging fails, the caller gets the logged exception back, not the logging
             ' error.
             Throw Err
