@@ -69,7 +69,7 @@ Public Class ModuleItem
     '#################################################################
     Public ReadOnly Property ModuleDesc() As String
         Get
-            Return _Row.tblModuleRow.ModuleName
+            Return _Row.tblModuleRow.Description
         End Get
     End Property
 
