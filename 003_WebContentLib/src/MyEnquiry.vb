@@ -436,8 +436,15 @@ Public Class MyEnquiry
         Dim ds As DataSet = MyWebService.SaveEnquiry(Me.MyEnquiryDataSet)
         _ds = Nothing
         _ds = New EnquiryDataSet
+        SetAutoNumberIDs(_ds)
         _ds.Merge(ds)
         _ds.AcceptChanges()
+        If _ds.tblEnquiry.Rows.Count > 0 Then _Row = _ds.tblEnquiry(_ds.tblEnquiry.Rows.Count - 1)
+        _MyInterestRow = Nothing
+        Dim InterestRow As EnquiryDataSet.tblMyInterestRow
+        For Each InterestRow In _ds.tblMyInterest.Rows
+            If InterestRow.RefNo = _Row.RefNo Then _MyInterestRow = InterestRow
+        Next
         Try
             Dim dt As EnquiryDataSet.tblEnquiryDataTable = _ds.tblEnquiry
             ' Uses the last row of the returned enquiry table. An empty table sends no email.
