@@ -46,6 +46,8 @@ Public Class SecurityMatrix2
         ' and group wrappers, so one row constructs a small chain of objects.
         _MenuList2 = New MenuList2(aRow.tblMenuList2RowParent)
         _SecurityMatrix1 = New SecurityMatrix1(aRow.tblSecurityMatrix1RowParent)
+        _MenuList1 = _SecurityMatrix1.MenuList1
+        _SecurityGroup = _SecurityMatrix1.SecurityGroup
     End Sub
 
     ''' <summary>
