@@ -59,6 +59,10 @@ Public Class SecurityMatrix3
         ' row here creates objects for all three menu levels. They are built once and do not
         ' follow later changes to the row's links.
         _SecurityMatrix2 = New SecurityMatrix2(aRow.tblSecurityMatrix2RowParent)
+        _SecurityMatrix1 = _SecurityMatrix2.SecurityMatrix1
+        _MenuList1 = _SecurityMatrix2.MenuList1
+        _MenuList2 = _SecurityMatrix2.MenuList2
+        _SecurityGroup = _SecurityMatrix2.SecurityGroup
         _MenuList3 = New MenuList3(aRow.tblMenuList3RowParent)
     End Sub
 
