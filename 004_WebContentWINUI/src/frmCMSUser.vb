@@ -208,10 +208,16 @@ Public Class frmCMSUser
 
     Private Function ValidateEntry() As Boolean
 
-        ' Only a user name is required; the security group is not checked.
+        ' A user name and a security group are required.
         If lblUserName.Text.Trim().Length <= 0 Then
             ToolStripStatusLabel1.Text = "Please select User"
             lblUserName.Focus()
+            Return False
+        End If
+
+        If SelectedSecurityGroup Is Nothing Then
+            ToolStripStatusLabel1.Text = "Please select Security Group"
+            cboSecurityGroup.Focus()
             Return False
         End If
 
