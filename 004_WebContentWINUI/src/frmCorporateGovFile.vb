@@ -85,6 +85,7 @@ Public Class frmCorporateGovFile
 
         Catch Ex As Exception
             MsgBox("Error: " & Ex.Message, MsgBoxStyle.OkOnly, "Error !!")
+            Exit Sub
         End Try
 
         Me.Close()
