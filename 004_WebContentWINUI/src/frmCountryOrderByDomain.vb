@@ -65,6 +65,14 @@ Public Class frmCountryOrderByDomain
             Return False
         End If
 
+        Dim IdxValue As Double = CDbl(txtIdx.Text)
+        If IdxValue < Short.MinValue - 0.5 OrElse IdxValue >= Short.MaxValue + 0.5 Then
+            ToolStripStatusLabel1.Text = "Please enter valid Index. The Index is out of range"
+            txtIdx.Focus()
+            txtIdx.SelectAll()
+            Return False
+        End If
+
         Return True
     End Function
 End Class
