@@ -40,8 +40,8 @@ Public Class frmLocationOnDomain
             Exit Sub
         End If
 
-        ' Trim drops spaces and line breaks the multiline box allows.
-        MyLocationOnDomain.SEOName = txtSEOName.Text.Trim
+        ' Line breaks the multiline box allows are removed, then spaces are trimmed.
+        MyLocationOnDomain.SEOName = txtSEOName.Text.Replace(vbCr, "").Replace(vbLf, "").Trim
         MyLocationOnDomain.ShowLocation = chkShowLocation.Checked
         Me.Close()
         Me.Dispose()
