@@ -306,11 +306,11 @@ Public Class frmLogin
         ' Whitespace-only input counts as blank. This matches the trimming in the Username and
         ' Password properties.
         If txtUsername.Text.Trim.Length = 0 Then
-            Me.StatusStrip1.Text = "Username cannot be blank"
+            LoadTextLine("Username cannot be blank")
             Me.txtUsername.Focus()
             Return False
         ElseIf txtPassword.Text.Trim.Length = 0 Then
-            Me.StatusStrip1.Text = "Password cannot be blank"
+            LoadTextLine("Password cannot be blank")
             Me.txtPassword.Focus()
             Return False
         End If
