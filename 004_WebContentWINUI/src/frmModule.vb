@@ -59,6 +59,15 @@ Public Class frmModule
 
             lblModuleOnDomain.Visible = True
             dgModuleOnDomain.Visible = True
+
+            DomainDataView.AllowEdit = True
+            If Not DomainDataView.Table.Columns.Contains("Included") Then
+                DomainDataView.Table.Columns.Add("Included", GetType(Boolean))
+            Else
+                For i As Integer = 0 To DomainDataView.Count - 1
+                    DomainDataView(i)("Included") = False
+                Next
+            End If
         Else
             MODDataView = theSystem.GetAllModuleOnDomain(MyModuleTemplate.ModuleID, 0)
 
