@@ -127,6 +127,7 @@ Public Class frmSelectCorporateGovFile
             MessageBoxIcon.Question, _
             MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
             theFile.Delete()
+            LoadDataView()
         End If
     End Sub
 
