@@ -73,7 +73,7 @@ Public Class frmSelectDataVersion
         Dim iVerNo As Integer = CInt(theView.Row("VersionNo"))
 
         If theSystem.HasChanges Then
-            Select Case MessageBox.Show("Do you wish to save changes before rollback the data?", "Save Changes", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
+            Select Case MessageBox.Show("Do you wish to save changes before rollback the data?", "Save Changes", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
                 Case Windows.Forms.DialogResult.Yes
                     theSystem.SaveChanges()
                 Case Windows.Forms.DialogResult.Cancel
