@@ -3,7 +3,7 @@ Imports ValbeRel
 
 Public Class frmSelectLocation
 
-    Private _LocationList As ArrayList
+    Private _LocationList As New ArrayList
 
 #Region "   Main    "
     Friend Sub ShowLocaiton()
