@@ -155,10 +155,10 @@ Public Class frmSelectLocationContent
         For Each loc In SelectedCity.Locations
             cboLocation.Items.Add(loc.LocationName)
         Next
+        AddHandler cboLocation.SelectedIndexChanged, AddressOf cboLocation_SelectedIndexChanged
         If cboLocation.Items.Count > 0 Then
             cboLocation.SelectedIndex = 0
         End If
-        AddHandler cboLocation.SelectedIndexChanged, AddressOf cboLocation_SelectedIndexChanged
     End Sub
 
     Private Sub cboLocation_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
