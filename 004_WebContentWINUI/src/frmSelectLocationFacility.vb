@@ -115,6 +115,7 @@ Public Class frmSelectLocationFacility
     Private Sub LoadCity()
         Dim city As City
         cboCity.Items.Clear()
+        cboLocation.Items.Clear()
         ' The city list stays empty when no country is selected.
         If (SelectedCountry Is Nothing) Then Exit Sub
         For Each city In SelectedCountry.Cities
@@ -195,6 +196,7 @@ Public Class frmSelectLocationFacility
             If System.Windows.Forms.MessageBox.Show("Are you sure you wish to remove this data?", "Delete Content", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 'remove the object from DB
                 toDel.Delete()
+                UpdateDataView()
             End If
         End If
     End Sub
