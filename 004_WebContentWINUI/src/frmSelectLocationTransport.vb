@@ -176,7 +176,11 @@ Public Class frmSelectLocationTransport
         Next
 
         ' Set first city is selected
-        If cboCity.Items.Count > 0 Then cboCity.SelectedIndex = 0
+        If cboCity.Items.Count > 0 Then
+            cboCity.SelectedIndex = 0
+        Else
+            LoadLocation()
+        End If
 
     End Sub
 
@@ -195,9 +199,12 @@ Public Class frmSelectLocationTransport
 
     Private Sub LoadLocation()
 
-        If SelectedCity Is Nothing Then Exit Sub
-
         cboLocation.Items.Clear()
+        If SelectedCity Is Nothing Then
+            LoadDataView()
+            Exit Sub
+        End If
+
         cboLocation.Items.Add("- View All -")
         For Each m_Location As Location In SelectedCity.Locations
             cboLocation.Items.Add(m_Location.LocationName)
@@ -222,6 +229,8 @@ Public Class frmSelectLocationTransport
 #Region "Load DataView"
 
     Private Sub LoadDataView()
+
+        LocationTransportDataView = Nothing
 
         ' Nothing for transport or location means "View All", so each combination picks the
         ' broader or narrower query.
@@ -253,11 +262,15 @@ Public Class frmSelectLocationTransport
             btnAdd.Enabled = False
         End If
 
-        bsLocationTransportContent.Filter = LocationTransportDataView.RowFilter ' Mono's BindingSource would clear the view's filter
+        If LocationTransportDataView IsNot Nothing Then bsLocationTransportContent.Filter = LocationTransportDataView.RowFilter ' Mono's BindingSource would clear the view's filter
         bsLocationTransportContent.DataSource = LocationTransportDataView
 
         dgLocationTransContent.DataSource = bsLocationTransportContent
-        ToolStripStatusLabel1.Text = "No of Location Transport:" & LocationTransportDataView.Count
+        If LocationTransportDataView Is Nothing Then
+            ToolStripStatusLabel1.Text = "No of Location Transport:0"
+        Else
+            ToolStripStatusLabel1.Text = "No of Location Transport:" & LocationTransportDataView.Count
+        End If
 
     End Sub
 
