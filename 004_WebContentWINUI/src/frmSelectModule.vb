@@ -94,6 +94,7 @@ Public Class frmSelectModule
         pNewSampleOption.MdiParent = Me.MdiParent
         If Me.dgModule.CurrentRow Is Nothing Then
             Me.ToolStripStatusLabel1.Text = "Invalid selection. Data Not Found"
+            pNewSampleOption.Dispose()
         Else
             If Me.SelectedDomain Is Nothing Then
                 ' With all domains shown, rows come from a DataView, so each row must be wrapped
