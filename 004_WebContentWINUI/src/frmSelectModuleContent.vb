@@ -122,6 +122,7 @@ Public Class frmSelectModuleContent
             cboModuleItem.Items.Clear()
 
             cboModuleItem.Enabled = False
+            LoadDataView()
         End If
     End Sub
 
