@@ -41,8 +41,8 @@ Public Class frmSelectNews
 
         LoadDomain()
         LoadLanguage()
-        LoadDataView()
         ToolStripStatusLabel1.Text = String.Empty
+        LoadDataView()
         Show()
 
         ' Handlers are attached only after the initial selections and the single LoadDataView
