@@ -113,6 +113,7 @@ Public Class frmSelectTabContent
                 cboTab.SelectedIndex = 0
             End If
         Else
+            cboTab.Items.Clear()
             cboTab.Enabled = False
             LoadDataView()
         End If
