@@ -109,7 +109,7 @@ Public Class frmTabContent
             Exit Sub
         Else
             If Me.CurrentMode = Mode.Add Then
-                Globals.theSystem.AddTabContent(Me.MyTab, Me.MyLanguage, Me.MyWebDomain, Me.txtTabContentTabName.Text, Me.txtTabContent.Text.Trim, Me.chkContentIncluded.Checked, Me.chkShowTabContent.Checked)
+                Globals.theSystem.AddTabContent(Me.MyTab, Me.MyLanguage, Me.MyWebDomain, Me.txtTabContentTabName.Text.Trim, Me.txtTabContent.Text.Trim, Me.chkContentIncluded.Checked, Me.chkShowTabContent.Checked)
             Else
                 Me.MyTabContent.TabName = Me.txtTabContentTabName.Text.Trim
                 Me.MyTabContent.Content = Me.txtTabContent.Text.Trim
