@@ -308,6 +308,17 @@ Public Class ExistingWindowTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub CMSUserWithoutSecurityGroupIsRejected()
+        Dim sys As WebContentSystem = SignedInSystem()
+        Dim f As New frmCMSUser
+        f.ShowAdd(CType(sys.SecurityGroupList(1), SecurityGroup))
+        f.lblUserName.Text = "editor"
+        f.cboSecurityGroup.SelectedIndex = 0 ' "--Select--"
+        WithModal(AddressOf Yes, Sub() f.btnOK.PerformClick()) ' an error box closes the window and fails the test
+        AssertRejected(f, f.ToolStripStatusLabel1, "Please select Security Group")
+    End Sub
+
     ' The editor is no CMS user again for the next run: its domain access removed, then itself.
     Private Shared Sub RemoveEditor()
         Dim sys As WebContentSystem = SignedInSystem()

@@ -43,6 +43,16 @@ Public Class PlaceWindowTests
     End Sub
 
     <Fact>
+    Public Sub CountryOrderOutOfRangeIsRejected()
+        Dim sys As WebContentSystem = TestServices.SignedInSystem()
+        Dim f As New frmCountryOrderByDomain
+        f.ShowCOByDomain(New CountryOrderByDomain(sys.GetCountryOrderByDomainList(CType(sys.WebDomainList(0), WebDomain))(0)))
+        f.txtIdx.Text = "40000"
+        f.btnOK.PerformClick()
+        AssertRejected(f, f.ToolStripStatusLabel1, "Please enter valid Index. The Index is out of range")
+    End Sub
+
+    <Fact>
     Public Sub LocationEditedThroughItsWindow()
         Dim sys As WebContentSystem = TestServices.SignedInSystem()
         Dim fax As String = Number()

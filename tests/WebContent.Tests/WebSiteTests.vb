@@ -77,6 +77,8 @@ Public Class WebSiteTests
         Assert.Equal("405", m.GetDiscountPrice("HK1", ProductType.MeetingRoom))
         Assert.Equal("1,200", m.GetCustomDeposit(hk1, ProductType.VirutalPlutimun))
         Assert.Equal("2,400", m.GetDefaultDeposit(hk1))
+        ' HK1 prices no boardroom, so it bears no tax (the service charge is on VP's price row).
+        Assert.Equal("0", m.GetTaxAmount("HK1", 1000, ProductType.Boardroom))
     End Sub
 
     ' The enquiry e-mails the mail sink has received that hold every given text.
@@ -147,6 +149,8 @@ Public Class WebSiteTests
         Assert.Equal("20/F Central Tower", site.AddressLine1(LanguageCode.ENG))
         Assert.Equal("+852 2000 0010", site.PhoneNumber)
         Assert.Equal("Smart Office", CType(site.GetAllSmartOffices(LanguageCode.ENG)(0), SmartOfficeProduct).Title)
+        ' A site whose location is not listed has no phone number.
+        Assert.Equal("", New LocationContentManager(1, ServiceURL, "XX001", False).IntPhoneNumber)
     End Sub
 
     ' A manager made after a version is committed downloads that version's file and reads it.
