@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Starts or stops the services the editor and the tests use, all on 127.0.0.1:
 #   the SQL Server stand-in (stubs/SqlServer, port 1433, databases fresh in run/db on each start),
-#   nginx (port 8080, host/nginx.conf) in front of mono-fastcgi-server4 (port 9000) hosting 005_WebContentWebService
+#   nginx (port 8080, host/nginx.conf) in front of mono-fastcgi-server4 (port 9000) hosting WebContentWebService
 #   and, under /example, the example web site (examples/WebSite, its cache folder Contents/ cleared on each start),
 #   the mail sink (python3-aiosmtpd, port 2525, mail kept as a Maildir in run/mail).
 # Builds nothing: build the solution first (dotnet build WebContent.sln).
@@ -9,7 +9,7 @@
 set -uo pipefail
 ROOT="$(cd "$(dirname "$0")/.." && pwd)"
 RUN="$ROOT/run"
-SITE="$ROOT/005_WebContentWebService/src"
+SITE="$ROOT/WebContentWebService/src"
 export MONO_IOMAP=all
 export USERPROFILE="${USERPROFILE:-$HOME}"
 
@@ -58,7 +58,7 @@ start() {
     mkdir -p "$RUN/db" "$RUN/nginx-tmp"
     local rc=0
 
-    mono "$ROOT/stubs/SqlServer/bin/Debug/net48/SqlServer.exe" "$RUN/db" "$ROOT/001_WebContentDBLib/sql" 1433 \
+    mono "$ROOT/stubs/SqlServer/bin/Debug/net48/SqlServer.exe" "$RUN/db" "$ROOT/WebContentDBLib/sql" 1433 \
         >"$RUN/sqlserver.log" 2>&1 &
     echo $! >"$RUN/sqlserver.pid"
 

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports WebContentLib
 Imports WebContentWINUI
 
-' The editor's jobs (004_WebContentWINUI) through its own code, against the running services
+' The editor's jobs (WebContentWINUI) through its own code, against the running services
 ' (scripts/services.sh start): the sign-in as frmLogin makes it, the main window's menu for a
 ' security group, and a domain change and a save from the main window.
 <Collection("WinForms")>

@@ -3,7 +3,7 @@ Imports ValbeRel.Database
 Imports ValbeRel.Encryption
 Imports WebContentDBLib
 
-' WebContentDB's jobs against the SQL Server stand-in on 127.0.0.1:1433 (seeded from 001_WebContentDBLib/sql).
+' WebContentDB's jobs against the SQL Server stand-in on 127.0.0.1:1433 (seeded from WebContentDBLib/sql).
 ' Tests that write make their own rows in domain 2 (or a target nobody else reads) so that order does not matter.
 Public Class WebContentDBTests
     Friend Const WebConnection As String = "Data Source=127.0.0.1,1433;Initial Catalog=SRV_WEB;User ID=webcontent;Password=webcontent"

@@ -623,7 +623,7 @@ INSERT INTO tblCorporateGovFileVersion (VersionNo) VALUES (1);
 INSERT INTO tblSmartOfficeVersion (VersionNo) VALUES (1);
 INSERT INTO tblBusinessServiceVersion (VersionNo) VALUES (1);
 
--- Languages (LanguageCode and LanguageISOCode are 003_WebContentLib's LanguageCode values and names)
+-- Languages (LanguageCode and LanguageISOCode are WebContentLib's LanguageCode values and names)
 INSERT INTO tblLanguage (LanguageCode, LanguageISOCode, DisplayCaption, DisplayURL, Active, Description, ContentCode) VALUES (1, 'ENG', 'English', 'en', 1, 'English', 'en');
 INSERT INTO tblLanguage (LanguageCode, LanguageISOCode, DisplayCaption, DisplayURL, Active, Description, ContentCode) VALUES (2, 'CHI', 'Chinese', 'zh', 1, 'Chinese', 'zh');
 
@@ -744,7 +744,7 @@ INSERT INTO tblLocationTransportContent (LocationCode, TransportID, Title, Conte
 INSERT INTO tblVirtualSite (SiteID, LocationCode, IsPrimary) VALUES ('HK001', 'HK1', 1);
 GO
 
--- Virtual products (ProductCode is 003_WebContentLib's ProductType; ItemID matches the MELDATIX price
+-- Virtual products (ProductCode is WebContentLib's ProductType; ItemID matches the MELDATIX price
 -- rows), with their names in product versions 1 (the web site's) and 2 (the editor's); smart office,
 -- business service, a corporate governance file.
 INSERT INTO tblVirtualProduct (ProductCode, Description, ItemID, OfferExtension) VALUES (5, 'Business Address', 'ADDR', 1);

@@ -5,7 +5,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports WebContentDBLib
 
-' The service that the SOAP client in 003_WebContentLib (WebContentWebService.vb) calls: one WebMethod per
+' The service that the SOAP client in WebContentLib (WebContentWebService.vb) calls: one WebMethod per
 ' proxy operation, with the proxy's operation and element names, each handing on to WebContentDB.
 <System.Web.Services.WebService(Namespace:="http://tempuri.org/")> _
 <System.Web.Services.WebServiceBinding(Name:="WebContentWebServiceSoap", ConformsTo:=WsiProfiles.BasicProfile1_1)> _
