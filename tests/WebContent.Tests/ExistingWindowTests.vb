@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports WebContentLib
 Imports WebContentWINUI
 
-' The editor windows of the first commit (WebContentWINUI, issue 9) through their own code, against
+' The editor windows of the first commit (WebContentWINUI) through their own code, against
 ' the running services (scripts/services.sh start): each job's result is read back from the service.
 ' Seeded domain 1 / English content is left as it was (new pages, domain 2, or edits put back).
 <Collection("WinForms")>

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports WebContentLib
 Imports WebContentWINUI
 
-' The product and service edit windows of the editor (WebContentWINUI, issue 12) through their
+' The product and service edit windows of the editor (WebContentWINUI) through their
 ' own code, against the running services (scripts/services.sh start): each window adds an item and
 ' edits it, both read back from the service, and turns down one entry.
 <Collection("WinForms")>
