@@ -120,9 +120,9 @@ Public Class frmSelectLocation
         ' A double-click with no current row does nothing.
         If dgLocation.CurrentRow Is Nothing Then : Exit Sub : End If
 
-        Dim theLocation As New frmLocation()
-        theLocation.MdiParent = Me.MdiParent
-        theLocation.ShowEdit(dgLocation.CurrentRow.DataBoundItem)
+        Dim LocationDetails As New frmLocation()
+        LocationDetails.MdiParent = Me.MdiParent
+        LocationDetails.ShowEdit(dgLocation.CurrentRow.DataBoundItem)
 
     End Sub
 

@@ -79,9 +79,9 @@ Public Class frmSelectModule
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        Dim pNewSampleOption As New frmModule()
-        pNewSampleOption.MdiParent = Me.MdiParent
-        pNewSampleOption.ShowAdd()
+        Dim ModuleDetails As New frmModule()
+        ModuleDetails.MdiParent = Me.MdiParent
+        ModuleDetails.ShowAdd()
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
@@ -90,19 +90,19 @@ Public Class frmSelectModule
     End Sub
 
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click, dgModule.DoubleClick
-        Dim pNewSampleOption As New frmModule()
-        pNewSampleOption.MdiParent = Me.MdiParent
+        Dim ModuleDetails As New frmModule()
+        ModuleDetails.MdiParent = Me.MdiParent
         If Me.dgModule.CurrentRow Is Nothing Then
             Me.ToolStripStatusLabel1.Text = "Invalid selection. Data Not Found"
-            pNewSampleOption.Dispose()
+            ModuleDetails.Dispose()
         Else
             If Me.SelectedDomain Is Nothing Then
                 ' With all domains shown, rows come from a DataView, so each row must be wrapped
                 ' in a ModuleTemplate. A single domain binds ModuleTemplate objects, which only
                 ' need a cast.
-                pNewSampleOption.ShowEdit(New WebContentLib.ModuleTemplate(Me.dgModule.CurrentRow.DataBoundItem))
+                ModuleDetails.ShowEdit(New WebContentLib.ModuleTemplate(Me.dgModule.CurrentRow.DataBoundItem))
             Else
-                pNewSampleOption.ShowEdit(CType(Me.dgModule.CurrentRow.DataBoundItem, WebContentLib.ModuleTemplate))
+                ModuleDetails.ShowEdit(CType(Me.dgModule.CurrentRow.DataBoundItem, WebContentLib.ModuleTemplate))
             End If
         End If
     End Sub

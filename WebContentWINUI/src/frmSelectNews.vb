@@ -103,9 +103,9 @@ Public Class frmSelectNews
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        Dim addimg As frmNews = New frmNews
-        addimg.MdiParent = Me.MdiParent
-        addimg.ShowAdd(SelectedLanguage, SelectedDomain)
+        Dim AddNews As frmNews = New frmNews
+        AddNews.MdiParent = Me.MdiParent
+        AddNews.ShowAdd(SelectedLanguage, SelectedDomain)
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
@@ -118,9 +118,9 @@ Public Class frmSelectNews
             ToolStripStatusLabel1.Text = "Invalid selection. Data Not Found"
             Exit Sub
         End If
-        Dim showimg As frmNews = New frmNews
-        showimg.MdiParent = Me.MdiParent
+        Dim EditNews As frmNews = New frmNews
+        EditNews.MdiParent = Me.MdiParent
         ' The grid is bound to a DataView, so DataBoundItem is that row's DataRowView.
-        showimg.ShowEdit(New News(dgNews.CurrentRow.DataBoundItem))
+        EditNews.ShowEdit(New News(dgNews.CurrentRow.DataBoundItem))
     End Sub
 End Class
