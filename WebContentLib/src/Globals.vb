@@ -166,7 +166,7 @@ Module Globals
         If PreviewMode Then
             NewDataVer = GetServerDataVersion(CacheType.Contents)
         Else
-            NewDataVer = GetContentDataVersion(DomainCode, 1)
+            NewDataVer = GetContentDataVersion(DomainCode, CacheType.Contents)
         End If
         Dim ds As New ContentDataSet
         Dim NewDs As DataSet
