@@ -55,7 +55,7 @@ Public Class IdleDetector
         'Gets the Thread and puts the hook into it
         Try
             hookproc = AddressOf MouseHookProc
-            hHook = SetWindowsHookEx(WH_MOUSE, hookproc, CType(IntPtr.Zero, IntPtr), AppDomain.GetCurrentThreadId())
+            hHook = SetWindowsHookEx(WH_MOUSE, hookproc, IntPtr.Zero, AppDomain.GetCurrentThreadId())
         Catch ex As Exception
             'Error Hooking Windows
         End Try

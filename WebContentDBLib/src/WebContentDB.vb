@@ -604,7 +604,7 @@ Public Class WebContentDB
         cmd.Parameters.Add(New SqlParameter("@DataType", DataType))
         Try
             cmd.Connection.Open()
-            ver = CObj(cmd.ExecuteScalar)
+            ver = cmd.ExecuteScalar
             If ver Is DBNull.Value Then Return 0 Else Return CInt(ver)
         Finally
             cmd.Connection.Close()

@@ -22,7 +22,7 @@ Public Class LogFunction
     Private Shared ReadOnly Property LogFile() As FileInfo
         Get
             ' One file per local calendar day, named yyyyMMdd followed by ErrLog.LOG.
-            Dim F As New FileInfo(LogPathDir.FullName & "\" & Format(Now, "yyyyMMdd").ToString & "ErrLog.LOG")
+            Dim F As New FileInfo(LogPathDir.FullName & "\" & Format(Now, "yyyyMMdd") & "ErrLog.LOG")
             If Not F.Exists Then
                 ' The handle is closed straight away so that AppendText can open the file
                 ' below.
