@@ -54,35 +54,26 @@ Public Class frmModule
     Private Sub LoadWebDomain()
         DomainDataView = theSystem.GetAllWebDomain
 
+        DomainDataView.AllowEdit = True
+        ' A Boolean column, so the check boxes show the ticks (Mono shows none for text).
+        ' Readers compare ToString.ToLower with "true" to accept both strings and Booleans.
+        If Not DomainDataView.Table.Columns.Contains("Included") Then
+            DomainDataView.Table.Columns.Add("Included", GetType(Boolean))
+        Else
+            ' A column left from an earlier load is cleared first, so only this module's
+            ' domains end up ticked.
+            For i As Integer = 0 To DomainDataView.Count - 1
+                DomainDataView(i)("Included") = False
+            Next
+        End If
+
         If CurrentMode = Mode.Add Then
             Me.Height = 550
 
             lblModuleOnDomain.Visible = True
             dgModuleOnDomain.Visible = True
-
-            DomainDataView.AllowEdit = True
-            If Not DomainDataView.Table.Columns.Contains("Included") Then
-                DomainDataView.Table.Columns.Add("Included", GetType(Boolean))
-            Else
-                For i As Integer = 0 To DomainDataView.Count - 1
-                    DomainDataView(i)("Included") = False
-                Next
-            End If
         Else
             MODDataView = theSystem.GetAllModuleOnDomain(MyModuleTemplate.ModuleID, 0)
-
-            DomainDataView.AllowEdit = True
-            ' A Boolean column, so the check boxes show the ticks (Mono shows none for text).
-            ' Readers compare ToString.ToLower with "true" to accept both strings and Booleans.
-            If Not DomainDataView.Table.Columns.Contains("Included") Then
-                DomainDataView.Table.Columns.Add("Included", GetType(Boolean))
-            Else
-                ' A column left from an earlier load is cleared first, so only this module's
-                ' domains end up ticked.
-                For i As Integer = 0 To DomainDataView.Count - 1
-                    DomainDataView(i)("Included") = False
-                Next
-            End If
 
             ' Matches every domain against every link row by DomainCode text, so the cost is
             ' domains times links.
