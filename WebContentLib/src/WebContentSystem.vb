@@ -158,7 +158,7 @@ Public Class WebContentSystem
         ' Because val has been cut to its date, the hour, minute, second and millisecond parts
         ' always come from midnight. The returned text already includes the enclosing single
         ' quotes.
-        Return "'" & Year(val) & "-" & AddZero(Str(Month(val)), 2) & "-" & AddZero(Str(Microsoft.VisualBasic.DateAndTime.Day(val)), 2) & " " & AddZero(Str(Hour(val)), 2) & ":" & AddZero(Str(Minute(val)), 2) & ":" & AddZero(Str(Second(val)), 2) & "." & AddZero(Str(val.Millisecond), 3) & "'"
+        Return "'" & Year(val) & "-" & AddZero(CStr(Month(val)), 2) & "-" & AddZero(CStr(Microsoft.VisualBasic.DateAndTime.Day(val)), 2) & " " & AddZero(CStr(Hour(val)), 2) & ":" & AddZero(CStr(Minute(val)), 2) & ":" & AddZero(CStr(Second(val)), 2) & "." & AddZero(CStr(val.Millisecond), 3) & "'"
     End Function
     
     Friend Function AddZero(ByVal str As String, Optional ByVal DestLength As Integer = 2) As String
@@ -398,16 +398,14 @@ Public Class WebContentSystem
     End Property
     Public ReadOnly Property TabListByPage(ByVal PageTemplate As PageTemplate) As ArrayList
         Get
-            ' This writes into the same field that TabList caches. After a call, TabList returns
-            ' this page's tabs instead of all tabs, until the field is set again.
-            Me._TabList = New ArrayList
+            Dim PageTabList As New ArrayList
             Dim dr As ContentDataSet.tblTabRow
             Dim drs() As DataRow = Me.MyContents.tblTab.Select("PageID =" & PageTemplate.PageID)
             For i As Integer = 0 To drs.Length - 1
                 dr = drs(i)
-                Me._TabList.Add(New Tab(dr))
+                PageTabList.Add(New Tab(dr))
             Next
-            Return Me._TabList
+            Return PageTabList
         End Get
     End Property
     Public Property VersionNo As String
@@ -1503,13 +1501,11 @@ Public Class WebContentSystem
         'It removes only one record from this table as it is ONLY called by RemoveContentRecord method within 
         'the content UI
         Dim dr As ContentDataSet.tblPageFooterOnDomainRow
-        For Each dr In Me.MyContents.tblPageFooterOnDomain.Rows()
+        For Each dr In Me.MyContents.tblPageFooterOnDomain.Select()
             If dr.PageID = PageID And dr.DomainCode = DomainCode Then
-                ' Rows.Remove takes the row out of the table instead of marking it Deleted, so
-                ' GetChanges never contains it and SaveChanges sends no delete for it. Exit Sub
-                ' has to follow straight away, because the Rows collection has just changed under
-                ' the For Each enumerator.
-                Me.MyContents.tblPageFooterOnDomain.Rows.Remove(dr)
+                ' Delete marks the row, so SaveChanges sends the delete to the server. Select
+                ' leaves out rows already marked, whose values can no longer be read.
+                dr.Delete()
                 Exit Sub
             End If
         Next

@@ -20,7 +20,7 @@ Public Class frmSelectTabContent
             ' As with pages, index 0 is "--View All--" and yields Nothing, so no tab filter is
             ' applied.
             If cboTab.SelectedIndex > 0 Then
-                Return CType(theSystem.TabList(cboTab.SelectedIndex - 1), Tab)
+                Return CType(theSystem.TabListByPage(SelectedPage)(cboTab.SelectedIndex - 1), Tab)
             End If
             Return Nothing
         End Get
