@@ -614,12 +614,13 @@ Public Class Location
             If _NearLocations Is Nothing Then
                 _NearLocations = New ArrayList
 
-                ' Near locations are the other locations under the same city row. Each one is
-                ' created with this object's language and domain and builds its own City through
-                ' the first constructor.
+                ' Near locations are the other locations under the same city row that are shown
+                ' on this domain. Each one is created with this object's language and domain and
+                ' builds its own City through the first constructor.
                 For Each aRow As WebContentDBLib.LocationDataSet.tblLocationRow In _Row.tblCityRow.GettblLocationRows
-                    If Not aRow.LocationCode = LocationCode And ShowLocation Then
-                        _NearLocations.Add(New Location(aRow, LanguageCode, DomainCode))
+                    Dim NearLocation As New Location(aRow, LanguageCode, DomainCode)
+                    If Not aRow.LocationCode = LocationCode And NearLocation.ShowLocation Then
+                        _NearLocations.Add(NearLocation)
                     End If
                 Next
             End If
@@ -933,10 +934,13 @@ Public Class Location
     ' GetNewLocationContentObject
     Public Function GetNewLocationContentObject(ByVal Language As Language, ByVal DomainCode As Integer) As LocationContent
         Dim aRow As WebContentDBLib.LocationDataSet.tblLocationContentRow = MyLocationDataSet.tblLocationContent.NewtblLocationContentRow
+        aRow.LocationCode = LocationCode
+        aRow.DomainCode = DomainCode
         aRow.AboutLocation = String.Empty
         aRow.Addr1 = String.Empty
         aRow.Addr2 = String.Empty
         aRow.Addr3 = String.Empty
+        aRow.Header = String.Empty
         aRow.HeaderDescription = String.Empty
         aRow.LanguageCode = Language.LanguageCode
         aRow.LocationName = String.Empty
@@ -1049,7 +1053,7 @@ Public Class Location
     End Sub
     Public Function GetLocationFacilityContent(ByVal FacilityType As FacilityType, ByVal idx As Integer, ByVal LanguageCode As LanguageCode) As LocationFacilityContent
         For Each aRow As WebContentDBLib.LocationDataSet.tblLocationFacilityContentRow In MyLocationDataSet.tblLocationFacilityContent.Select("FacilityTypeID=" & FacilityType.FacilityTypeID & " AND idx=" & idx & " AND LanguageCode=" & LanguageCode)
-            If aRow.FacilityTypeID = FacilityType.FacilityTypeID And aRow.idx = idx And aRow.LanguageCode = LanguageCode Then
+            If aRow.FacilityTypeID = FacilityType.FacilityTypeID And aRow.idx = idx And aRow.LanguageCode = LanguageCode And aRow.LocationCode = LocationCode Then
                 Return New LocationFacilityContent(aRow)
             End If
         Next
@@ -1102,9 +1106,11 @@ Public Class Location
         aRow.Addr1 = String.Empty
         aRow.Addr2 = String.Empty
         aRow.Addr3 = String.Empty
+        aRow.Header = String.Empty
         aRow.HeaderDescription = String.Empty
         aRow.LanguageCode = LanguageCode
         aRow.LocationCode = LocationCode
+        aRow.DomainCode = DomainCode
         aRow.LocationName = String.Empty
         aRow.MetaContents = String.Empty
         aRow.MetaKeywords = String.Empty
