@@ -41,6 +41,7 @@ Public Class CountryOrderByDomain
         If TypeOf DataBoundItem Is DataRowView Then
             If TypeOf CType(DataBoundItem, DataRowView).Row Is WebContentDBLib.LocationDataSet.tblCountryOrderByDomainRow Then
                 _Row = CType(CType(DataBoundItem, DataRowView).Row, WebContentDBLib.LocationDataSet.tblCountryOrderByDomainRow)
+                _Country = New Country(_Row.tblCountryRow, LanguageCode.ENG, _Row.DomainCode)
                 Exit Sub
             End If
         End If

@@ -52,6 +52,8 @@ Public Class OTIISCMSUser
 
     Public ReadOnly Property CMSUser() As CMSUser
         Get
+            ' The CMS user row of this user, when one has been added; Nothing otherwise.
+            If _CMSUser Is Nothing AndAlso _Row.GettblCMSUserRows.Length > 0 Then _CMSUser = New CMSUser(_Row.GettblCMSUserRows(0))
             Return _CMSUser
         End Get
 
