@@ -1,6 +1,7 @@
 Imports WebContentDBLib
 
 Public Class ModuleImageFile
+    Implements IComparable
     Dim _Row As ContentDataSet.tblModuleImageRow
 
     Private ReadOnly Property Description() As String
@@ -21,4 +22,15 @@ Public Class ModuleImageFile
     Friend Sub New(ByVal aRow As ContentDataSet.tblModuleImageRow)
         _Row = aRow
     End Sub
+
+    ''' <summary>
+    ''' Files are ordered by Description. Any object that is not a ModuleImageFile compares as equal
+    ''' and returns 0.
+    ''' </summary>
+    Public Function CompareTo(ByVal obj As Object) As Integer Implements System.IComparable.CompareTo
+        If TypeOf obj Is ModuleImageFile Then
+            Return String.Compare(Description, CType(obj, ModuleImageFile).Description)
+        End If
+        Return 0
+    End Function
 End Class

@@ -129,6 +129,7 @@ Public Class ModuleTemplate
         V.WebDomain = MyDomain
         V.Language = Language
         V.ModuleTemplate = Me
+        If Not ModuleItem Is Nothing Then V.RowFilter &= " AND ModuleItemID=" & ModuleItem.ModuleItemID
         Return V
     End Function
 
