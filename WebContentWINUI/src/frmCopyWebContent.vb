@@ -141,6 +141,10 @@ Public Class frmCopyWebContent
     ''' differ. For example, en to fr unticked is rejected, and en to en ticked is rejected.
     ''' </summary>
     Private Function ValidateEntry() As Boolean
+        If SelectedFromLanguage Is Nothing OrElse SelectedToLanguage Is Nothing Then
+            ToolStripStatusLabel1.Text = "Please select Language"
+            Return False
+        End If
         If SelectedFromDomain.DomainCode = SelectedToDomain.DomainCode AndAlso SelectedFromLanguage.LanguageCode = SelectedToLanguage.LanguageCode Then
             ToolStripStatusLabel1.Text = "Domain and Language are the same. Cannot be copied over"
             cboToDomain.Focus()
