@@ -164,11 +164,12 @@ End Class
 
             End If
 
+            ' A SetCellImageFormat handler sets ImageIndex to a position in ImageList that holds a
+            ' Bitmap. While it is left at -1, only the text is painted.
+            If args.ImageIndex < 0 Then Exit Sub
             Dim source_image As Bitmap
             Dim pt_unit As GraphicsUnit = GraphicsUnit.Point
             Dim source_rect As RectangleF
-            ' A SetCellImageFormat handler must set ImageIndex to a valid position in ImageList
-            ' that holds a Bitmap. The lookup is unchecked, and the index starts at -1.
             source_image = CType(_ImageList(args.ImageIndex), Bitmap)
             ' pt_unit is passed by reference, so after this call it holds the unit the image
             ' reports. DrawImage below reads the source rectangle in that same unit.
