@@ -40,7 +40,8 @@ Module Globals
     End Property
 
     Friend Const WEBSERVICECREDENTIALUSERNAME As String = "webcontent_service"
-    Friend Const WEBSERVICECREDENTIALPASSWORD As String = "<password>"
+    ' Each deployment sets its own password in its configuration file.
+    Friend ReadOnly WEBSERVICECREDENTIALPASSWORD As String = System.Configuration.ConfigurationManager.AppSettings("WebContentWebServicePassword")
 
     Private _MyWebService As WebContentWebService.WebContentWebService
     Friend ReadOnly Property MyWebService() As WebContentWebService.WebContentWebService
