@@ -107,6 +107,7 @@ Public Class ContentWindowTests
         f.btnOK.PerformClick()
         Assert.True(f.IsDisposed)
         sys.SaveChanges()
+        Assert.Equal(1, mdl.GetAllModuleContents(item, lang, sys.CurrentDomain).Count) ' the module's view of this item alone
 
         sys.Refresh()
         Dim view As ModuleContentView = sys.GetAllModuleContents(sys.CurrentDomain, lang, mdl, item)

@@ -83,6 +83,7 @@ Public Class ExistingWindowTests
         Dim sys As WebContentSystem = SignedInSystem()
         Dim f As New frmTabContent
         f.ShowAdd(CType(sys.TabListByPage(page)(0), Tab), Lang(0), Domain(1))
+        Assert.Equal(sys.GetAllTab(Nothing).Count, sys.TabList.Count) ' one page's list leaves the list of all tabs whole
         f.txtTabContentTabName.Text = "tab name"
         f.chkContentIncluded.Checked = True
         f.txtTabContent.Text = "tab content"
@@ -128,6 +129,13 @@ Public Class ExistingWindowTests
         Dim row As DataRowView = Find(sys.GetFooterOnDomainContent(page.PageID), "LinkDescription", "footer")
         Assert.Equal(2, CInt(row("DomainCode")))
         Call New PageFooterOnDomain(row).Delete() ' as frmSelectPageFooterOnDomain's Remove does
+        sys.SaveChanges()
+        Assert.Equal(0, New WebContentSystem().GetFooterOnDomainContent(page.PageID).Count)
+        sys.AddFooterOnDomainContent(page, Domain(0), "footer.aspx", "footer", "tag")
+        sys.AddFooterOnDomainContent(page, Domain(1), "footer.aspx", "footer", "tag")
+        sys.SaveChanges()
+        sys.RemoveFooterOnDomainContent(page.PageID, 1)
+        sys.RemoveFooterOnDomainContent(page.PageID, 2)
         sys.SaveChanges()
         Assert.Equal(0, New WebContentSystem().GetFooterOnDomainContent(page.PageID).Count)
     End Sub
@@ -275,6 +283,7 @@ Public Class ExistingWindowTests
             Dim back As New WebContentSystem
             Assert.Equal(2, back.GetCMSUser("editor").SecurityGroupID)
             Assert.Equal(2, CInt(Find(back.GetAllUserOnDomain("editor"), "UserName", "editor")("DomainCode")))
+            Assert.Equal(2, New OTIISCMSUser(Find(back.GetAllOTIISCMSUser(), "Username", "editor")).CMSUser.SecurityGroupID)
         Finally
             RemoveEditor()
         End Try
@@ -395,6 +404,16 @@ Public Class ExistingWindowTests
             source.PageTitle = "Serviced Offices"
             sys.SaveChanges()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub CopyToADomainWithoutLanguagesIsRejected()
+        SignedInSystem()
+        Dim f As New frmCopyWebContent
+        f.ShowDomainAndLanguage()
+        f.cboToLanguage.Items.Clear() ' as LoadToLanguage leaves it for a domain with no languages
+        f.btnOK.PerformClick()
+        AssertRejected(f, f.ToolStripStatusLabel1, "Please select Language")
     End Sub
 
 End Class

@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports System.Windows.Forms
 Imports WebContentLib
 Imports WebContentWINUI
@@ -46,7 +47,9 @@ Public Class PlaceWindowTests
     Public Sub CountryOrderOutOfRangeIsRejected()
         Dim sys As WebContentSystem = TestServices.SignedInSystem()
         Dim f As New frmCountryOrderByDomain
-        f.ShowCOByDomain(New CountryOrderByDomain(sys.GetCountryOrderByDomainList(CType(sys.WebDomainList(0), WebDomain))(0)))
+        Dim order As New CountryOrderByDomain(sys.GetCountryOrderByDomainList(CType(sys.WebDomainList(0), WebDomain))(0))
+        Assert.Equal(order.CountryCode, order.Country.CountryCode)
+        f.ShowCOByDomain(order)
         f.txtIdx.Text = "40000"
         f.btnOK.PerformClick()
         AssertRejected(f, f.ToolStripStatusLabel1, "Please enter valid Index. The Index is out of range")
@@ -111,6 +114,33 @@ Public Class PlaceWindowTests
 
         sys.Refresh()
         Assert.Equal("Edited through frmLocationContent", sys.GetLocation("HK1").GetAllLocationContents(lang, domain.DomainCode)(0)("PageTitle"))
+    End Sub
+
+    ' Two more locations of HK1's city, in this system's data only: HK2 hidden on domain 1, HK3 with
+    ' no content or facilities. Each location lists, finds and adds only rows of its own.
+    <Fact>
+    Public Sub LocationsKeepToTheirOwnRows()
+        Dim sys As WebContentSystem = TestServices.SignedInSystem()
+        Dim ds As WebContentDBLib.LocationDataSet = CType(sys.GetLocationOnDomainList().Table.DataSet, WebContentDBLib.LocationDataSet)
+        For Each code As String In {"HK2", "HK3"}
+            Dim row As WebContentDBLib.LocationDataSet.tblLocationRow = ds.tblLocation.NewtblLocationRow
+            row.ItemArray = ds.tblLocation.FindByLocationCode("HK1").ItemArray
+            row.LocationCode = code
+            ds.tblLocation.AddtblLocationRow(row)
+        Next
+        ds.tblLocationOnDomain.AddtblLocationOnDomainRow(1, ds.tblLocation.FindByLocationCode("HK2"), "hidden", False)
+        Dim eng As Language = CType(sys.LanguageList(0), Language)
+
+        Assert.Equal({"HK3"}, sys.GetLocation("HK1").LocationsNearMe.Cast(Of Location).Select(Function(l) l.LocationCode))
+        Dim facility As FacilityType = sys.FacilityTypeList.Cast(Of FacilityType).Single(Function(t) t.FacilityTypeID = 2)
+        Assert.NotNull(sys.GetLocation("HK1").GetLocationFacilityContent(facility, 1, LanguageCode.ENG))
+        Assert.Null(sys.GetLocation("HK3").GetLocationFacilityContent(facility, 1, LanguageCode.ENG))
+
+        Dim hk3 As Location = sys.GetLocation("HK3")
+        hk3.AddLocationContent(hk3.GetNewLocationContentObject(eng, 2))
+        Assert.NotNull(hk3.GetLocationContent(eng, 2))
+        sys.GetLocation("HK2").AltTag = "Second tower"
+        Assert.Equal("Second tower", sys.GetLocation("HK2").AltTag)
     End Sub
 
     <Fact>

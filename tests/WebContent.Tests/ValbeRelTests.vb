@@ -50,11 +50,14 @@ Public Class ValbeRelTests
     Public Sub DataGridFormatRaisesSetCellFormatAndPaintsWithItsBrush()
         Dim table As New DataTable("T")
         table.Columns.Add("Name")
+        table.Columns.Add("Pic")
         table.Rows.Add("a")
         table.Rows.Add("b")
         Dim col As New DataGridFormattableTextBoxColumn(0) With {.MappingName = "Name", .Width = 100}
         Dim style As New DataGridTableStyle() With {.MappingName = "T"}
         style.GridColumnStyles.Add(col)
+        ' No SetCellImageFormat handler: the image column's cells keep ImageIndex -1 and show only text.
+        style.GridColumnStyles.Add(New DataGridFormattableImageColumn(1) With {.MappingName = "Pic", .Width = 50})
         Dim rows As New List(Of Integer)
         AddHandler col.SetCellFormat, Sub(s, e)
                                           rows.Add(e.Row)
